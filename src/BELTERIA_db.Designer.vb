@@ -4,8 +4,8 @@ Option Explicit On
 Imports System
 Imports System.Collections.Generic
 Imports System.Data
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Linq
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
@@ -13,10 +13,10 @@ Imports System.Xml.Serialization
 
 
 <System.Serializable(),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestioncacoaModel", Name:="simulaciones"),  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestioncacoaModel", Name:="simulaciones"),  _
  System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class simulaciones
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     Private _CostesProduccion As CostesProduccionClass
     
@@ -67,7 +67,7 @@ Public Class simulaciones
         Return simulaciones
     End Function
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idSimulaciones() As Integer
         Get
@@ -76,14 +76,14 @@ Public Class simulaciones
         Set
             If (_idSimulaciones <> value) Then
                 ReportPropertyChanging("idSimulaciones")
-                _idSimulaciones = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idSimulaciones")
+                _idSimulaciones = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idSimulaciones")
                 ReportPropertyChanged("idSimulaciones")
             End If
         End Set
     End Property
     Private _idSimulaciones As Integer
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idCodigo() As Integer
         Get
@@ -91,13 +91,13 @@ Public Class simulaciones
         End Get
         Set
             ReportPropertyChanging("idCodigo")
-            _idCodigo = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCodigo")
+            _idCodigo = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCodigo")
             ReportPropertyChanged("idCodigo")
         End Set
     End Property
     Private _idCodigo As Integer
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Descripcion() As String
         Get
@@ -105,13 +105,13 @@ Public Class simulaciones
         End Get
         Set
             ReportPropertyChanging("Descripcion")
-            _Descripcion = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false, "Descripcion")
+            _Descripcion = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, false, "Descripcion")
             ReportPropertyChanged("Descripcion")
         End Set
     End Property
     Private _Descripcion As String
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idTipo() As Integer
         Get
@@ -119,13 +119,13 @@ Public Class simulaciones
         End Get
         Set
             ReportPropertyChanging("idTipo")
-            _idTipo = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idTipo")
+            _idTipo = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idTipo")
             ReportPropertyChanged("idTipo")
         End Set
     End Property
     Private _idTipo As Integer
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idFicheroXML() As Integer
         Get
@@ -133,13 +133,13 @@ Public Class simulaciones
         End Get
         Set
             ReportPropertyChanging("idFicheroXML")
-            _idFicheroXML = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idFicheroXML")
+            _idFicheroXML = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idFicheroXML")
             ReportPropertyChanged("idFicheroXML")
         End Set
     End Property
     Private _idFicheroXML As Integer
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FechaCreacion() As Date
         Get
@@ -147,13 +147,13 @@ Public Class simulaciones
         End Get
         Set
             ReportPropertyChanging("FechaCreacion")
-            _FechaCreacion = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaCreacion")
+            _FechaCreacion = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaCreacion")
             ReportPropertyChanged("FechaCreacion")
         End Set
     End Property
     Private _FechaCreacion As Date
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FechaModificacion() As Global.System.Nullable(Of Date)
         Get
@@ -161,13 +161,13 @@ Public Class simulaciones
         End Get
         Set
             ReportPropertyChanging("FechaModificacion")
-            _FechaModificacion = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaModificacion")
+            _FechaModificacion = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaModificacion")
             ReportPropertyChanged("FechaModificacion")
         End Set
     End Property
     Private _FechaModificacion As Global.System.Nullable(Of Date)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Ocultar() As SByte
         Get
@@ -175,13 +175,13 @@ Public Class simulaciones
         End Get
         Set
             ReportPropertyChanging("Ocultar")
-            _Ocultar = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Ocultar")
+            _Ocultar = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Ocultar")
             ReportPropertyChanged("Ocultar")
         End Set
     End Property
     Private _Ocultar As SByte
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Total() As Global.System.Nullable(Of Double)
         Get
@@ -189,13 +189,13 @@ Public Class simulaciones
         End Get
         Set
             ReportPropertyChanging("Total")
-            _Total = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Total")
+            _Total = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Total")
             ReportPropertyChanged("Total")
         End Set
     End Property
     Private _Total As Global.System.Nullable(Of Double)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property CosteHPTrabajador() As Global.System.Nullable(Of Double)
         Get
@@ -203,7 +203,7 @@ Public Class simulaciones
         End Get
         Set
             ReportPropertyChanging("CosteHPTrabajador")
-            _CosteHPTrabajador = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteHPTrabajador")
+            _CosteHPTrabajador = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteHPTrabajador")
             ReportPropertyChanged("CosteHPTrabajador")
         End Set
     End Property
@@ -212,25 +212,25 @@ Public Class simulaciones
     <System.Xml.Serialization.XmlIgnoreAttribute(),  _
      System.Xml.Serialization.SoapIgnoreAttribute(),  _
      System.Runtime.Serialization.DataMemberAttribute(),  _
-     System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "simulacionCodigo", "accesoherramienta")>  _
+     System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "simulacionCodigo", "accesoherramienta")>  _
     Public Property accesoherramienta() As accesoherramienta
         Get
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of accesoherramienta)("gestioncacoaModel.simulacionCodigo", "accesoherramienta").Value
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of accesoherramienta)("gestioncacoaModel.simulacionCodigo", "accesoherramienta").Value
         End Get
         Set
-            CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of accesoherramienta)("gestioncacoaModel.simulacionCodigo", "accesoherramienta").Value = value
+            CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of accesoherramienta)("gestioncacoaModel.simulacionCodigo", "accesoherramienta").Value = value
         End Set
     End Property
 
     <System.ComponentModel.BrowsableAttribute(false),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property accesoherramientaReference() As System.Data.Objects.DataClasses.EntityReference(Of accesoherramienta)
+    Public Property accesoherramientaReference() As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of accesoherramienta)
         Get
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of accesoherramienta)("gestioncacoaModel.simulacionCodigo", "accesoherramienta")
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of accesoherramienta)("gestioncacoaModel.simulacionCodigo", "accesoherramienta")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of accesoherramienta)("gestioncacoaModel.simulacionCodigo", "accesoherramienta", value)
+                CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of accesoherramienta)("gestioncacoaModel.simulacionCodigo", "accesoherramienta", value)
             End If
         End Set
     End Property
@@ -238,25 +238,25 @@ Public Class simulaciones
     <System.Xml.Serialization.XmlIgnoreAttribute(),  _
      System.Xml.Serialization.SoapIgnoreAttribute(),  _
      System.Runtime.Serialization.DataMemberAttribute(),  _
-     System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "simulacionTipo", "enumeraciones")>  _
+     System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "simulacionTipo", "enumeraciones")>  _
     Public Property enumeraciones() As enumeraciones
         Get
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestioncacoaModel.simulacionTipo", "enumeraciones").Value
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestioncacoaModel.simulacionTipo", "enumeraciones").Value
         End Get
         Set
-            CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestioncacoaModel.simulacionTipo", "enumeraciones").Value = value
+            CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestioncacoaModel.simulacionTipo", "enumeraciones").Value = value
         End Set
     End Property
 
     <System.ComponentModel.BrowsableAttribute(false),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property enumeracionesReference() As System.Data.Objects.DataClasses.EntityReference(Of enumeraciones)
+    Public Property enumeracionesReference() As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of enumeraciones)
         Get
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestioncacoaModel.simulacionTipo", "enumeraciones")
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestioncacoaModel.simulacionTipo", "enumeraciones")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of enumeraciones)("gestioncacoaModel.simulacionTipo", "enumeraciones", value)
+                CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of enumeraciones)("gestioncacoaModel.simulacionTipo", "enumeraciones", value)
             End If
         End Set
     End Property
@@ -264,25 +264,25 @@ Public Class simulaciones
     <System.Xml.Serialization.XmlIgnoreAttribute(),  _
      System.Xml.Serialization.SoapIgnoreAttribute(),  _
      System.Runtime.Serialization.DataMemberAttribute(),  _
-     System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "simulacionFichero", "ficheros")>  _
+     System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "simulacionFichero", "ficheros")>  _
     Public Property ficheros() As ficheros
         Get
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestioncacoaModel.simulacionFichero", "ficheros").Value
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestioncacoaModel.simulacionFichero", "ficheros").Value
         End Get
         Set
-            CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestioncacoaModel.simulacionFichero", "ficheros").Value = value
+            CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestioncacoaModel.simulacionFichero", "ficheros").Value = value
         End Set
     End Property
 
     <System.ComponentModel.BrowsableAttribute(false),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property ficherosReference() As System.Data.Objects.DataClasses.EntityReference(Of ficheros)
+    Public Property ficherosReference() As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ficheros)
         Get
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestioncacoaModel.simulacionFichero", "ficheros")
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestioncacoaModel.simulacionFichero", "ficheros")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ficheros)("gestioncacoaModel.simulacionFichero", "ficheros", value)
+                CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ficheros)("gestioncacoaModel.simulacionFichero", "ficheros", value)
             End If
         End Set
     End Property
@@ -290,14 +290,14 @@ Public Class simulaciones
     <System.Xml.Serialization.XmlIgnoreAttribute(),  _
      System.Xml.Serialization.SoapIgnoreAttribute(),  _
      System.Runtime.Serialization.DataMemberAttribute(),  _
-     System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "simcoef_simulaciones", "simulacionescoeficientescalculocostes")>  _
-    Public Property simulacionescoeficientescalculocostes() As System.Data.Objects.DataClasses.EntityCollection(Of simulacionescoeficientescalculocostes)
+     System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "simcoef_simulaciones", "simulacionescoeficientescalculocostes")>  _
+    Public Property simulacionescoeficientescalculocostes() As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of simulacionescoeficientescalculocostes)
         Get
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of simulacionescoeficientescalculocostes)("gestioncacoaModel.simcoef_simulaciones", "simulacionescoeficientescalculocostes")
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of simulacionescoeficientescalculocostes)("gestioncacoaModel.simcoef_simulaciones", "simulacionescoeficientescalculocostes")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of simulacionescoeficientescalculocostes)("gestioncacoaModel.simcoef_simulaciones", "simulacionescoeficientescalculocostes", value)
+                CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of simulacionescoeficientescalculocostes)("gestioncacoaModel.simcoef_simulaciones", "simulacionescoeficientescalculocostes", value)
             End If
         End Set
     End Property
@@ -305,10 +305,10 @@ Public Class simulaciones
 End Class
 
 <System.Serializable(),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestioncacoaModel", Name:="entidades"),  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestioncacoaModel", Name:="entidades"),  _
  System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class entidades
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     Public ReadOnly Property RazonSocialCIF() As Object
         Get
@@ -344,7 +344,7 @@ Public Class entidades
         Return entidades
     End Function
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property idEntidad() As Integer
         Get
@@ -353,14 +353,14 @@ Public Class entidades
         Set(ByVal value As Integer)
             If (_idEntidad <> value) Then
                 ReportPropertyChanging("idEntidad")
-                _idEntidad = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idEntidad")
+                _idEntidad = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idEntidad")
                 ReportPropertyChanged("idEntidad")
             End If
         End Set
     End Property
     Private _idEntidad As Integer
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CIF() As String
         Get
@@ -368,13 +368,13 @@ Public Class entidades
         End Get
         Set(ByVal value As String)
             ReportPropertyChanging("CIF")
-            _CIF = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "CIF")
+            _CIF = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "CIF")
             ReportPropertyChanged("CIF")
         End Set
     End Property
     Private _CIF As String
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property RazonSocial() As String
         Get
@@ -382,13 +382,13 @@ Public Class entidades
         End Get
         Set(ByVal value As String)
             ReportPropertyChanging("RazonSocial")
-            _RazonSocial = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "RazonSocial")
+            _RazonSocial = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "RazonSocial")
             ReportPropertyChanged("RazonSocial")
         End Set
     End Property
     Private _RazonSocial As String
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property idTipoDomicilio() As Global.System.Nullable(Of Integer)
         Get
@@ -396,13 +396,13 @@ Public Class entidades
         End Get
         Set(ByVal value As Global.System.Nullable(Of Integer))
             ReportPropertyChanging("idTipoDomicilio")
-            _idTipoDomicilio = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idTipoDomicilio")
+            _idTipoDomicilio = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idTipoDomicilio")
             ReportPropertyChanged("idTipoDomicilio")
         End Set
     End Property
     Private _idTipoDomicilio As Global.System.Nullable(Of Integer)
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Domicilio() As String
         Get
@@ -410,13 +410,13 @@ Public Class entidades
         End Get
         Set(ByVal value As String)
             ReportPropertyChanging("Domicilio")
-            _Domicilio = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Domicilio")
+            _Domicilio = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Domicilio")
             ReportPropertyChanged("Domicilio")
         End Set
     End Property
     Private _Domicilio As String
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CodigoPostal() As String
         Get
@@ -424,13 +424,13 @@ Public Class entidades
         End Get
         Set(ByVal value As String)
             ReportPropertyChanging("CodigoPostal")
-            _CodigoPostal = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "CodigoPostal")
+            _CodigoPostal = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "CodigoPostal")
             ReportPropertyChanged("CodigoPostal")
         End Set
     End Property
     Private _CodigoPostal As String
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Provincia() As String
         Get
@@ -438,13 +438,13 @@ Public Class entidades
         End Get
         Set(ByVal value As String)
             ReportPropertyChanging("Provincia")
-            _Provincia = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Provincia")
+            _Provincia = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Provincia")
             ReportPropertyChanged("Provincia")
         End Set
     End Property
     Private _Provincia As String
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Poblacion() As String
         Get
@@ -452,13 +452,13 @@ Public Class entidades
         End Get
         Set(ByVal value As String)
             ReportPropertyChanging("Poblacion")
-            _Poblacion = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Poblacion")
+            _Poblacion = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Poblacion")
             ReportPropertyChanged("Poblacion")
         End Set
     End Property
     Private _Poblacion As String
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Nacion() As String
         Get
@@ -466,13 +466,13 @@ Public Class entidades
         End Get
         Set(ByVal value As String)
             ReportPropertyChanging("Nacion")
-            _Nacion = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Nacion")
+            _Nacion = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Nacion")
             ReportPropertyChanged("Nacion")
         End Set
     End Property
     Private _Nacion As String
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Titulacion() As String
         Get
@@ -480,13 +480,13 @@ Public Class entidades
         End Get
         Set(ByVal value As String)
             ReportPropertyChanging("Titulacion")
-            _Titulacion = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Titulacion")
+            _Titulacion = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Titulacion")
             ReportPropertyChanged("Titulacion")
         End Set
     End Property
     Private _Titulacion As String
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Telefono1() As String
         Get
@@ -494,13 +494,13 @@ Public Class entidades
         End Get
         Set(ByVal value As String)
             ReportPropertyChanging("Telefono1")
-            _Telefono1 = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Telefono1")
+            _Telefono1 = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Telefono1")
             ReportPropertyChanged("Telefono1")
         End Set
     End Property
     Private _Telefono1 As String
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Telefono2() As String
         Get
@@ -508,13 +508,13 @@ Public Class entidades
         End Get
         Set(ByVal value As String)
             ReportPropertyChanging("Telefono2")
-            _Telefono2 = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Telefono2")
+            _Telefono2 = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Telefono2")
             ReportPropertyChanged("Telefono2")
         End Set
     End Property
     Private _Telefono2 As String
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FAX() As String
         Get
@@ -522,13 +522,13 @@ Public Class entidades
         End Get
         Set(ByVal value As String)
             ReportPropertyChanging("FAX")
-            _FAX = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "FAX")
+            _FAX = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "FAX")
             ReportPropertyChanged("FAX")
         End Set
     End Property
     Private _FAX As String
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Email() As String
         Get
@@ -536,13 +536,13 @@ Public Class entidades
         End Get
         Set(ByVal value As String)
             ReportPropertyChanging("Email")
-            _Email = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Email")
+            _Email = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Email")
             ReportPropertyChanged("Email")
         End Set
     End Property
     Private _Email As String
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Representante() As String
         Get
@@ -550,13 +550,13 @@ Public Class entidades
         End Get
         Set(ByVal value As String)
             ReportPropertyChanging("Representante")
-            _Representante = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Representante")
+            _Representante = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Representante")
             ReportPropertyChanged("Representante")
         End Set
     End Property
     Private _Representante As String
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CIFRepresentante() As String
         Get
@@ -564,13 +564,13 @@ Public Class entidades
         End Get
         Set(ByVal value As String)
             ReportPropertyChanging("CIFRepresentante")
-            _CIFRepresentante = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "CIFRepresentante")
+            _CIFRepresentante = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "CIFRepresentante")
             ReportPropertyChanged("CIFRepresentante")
         End Set
     End Property
     Private _CIFRepresentante As String
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property RepresentanteComo() As String
         Get
@@ -578,13 +578,13 @@ Public Class entidades
         End Get
         Set(ByVal value As String)
             ReportPropertyChanging("RepresentanteComo")
-            _RepresentanteComo = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "RepresentanteComo")
+            _RepresentanteComo = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "RepresentanteComo")
             ReportPropertyChanged("RepresentanteComo")
         End Set
     End Property
     Private _RepresentanteComo As String
 
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FechaBaja() As Global.System.Nullable(Of Date)
         Get
@@ -592,7 +592,7 @@ Public Class entidades
         End Get
         Set(ByVal value As Global.System.Nullable(Of Date))
             ReportPropertyChanging("FechaBaja")
-            _FechaBaja = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaBaja")
+            _FechaBaja = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaBaja")
             ReportPropertyChanged("FechaBaja")
         End Set
     End Property
@@ -601,14 +601,14 @@ Public Class entidades
     <System.Xml.Serialization.XmlIgnoreAttribute(), _
      System.Xml.Serialization.SoapIgnoreAttribute(), _
      System.Runtime.Serialization.DataMemberAttribute(), _
-     System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_componentesentidades_entidades", "componentesentidades")> _
-    Public Property componentesentidades() As System.Data.Objects.DataClasses.EntityCollection(Of componentesentidades)
+     System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_componentesentidades_entidades", "componentesentidades")> _
+    Public Property componentesentidades() As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of componentesentidades)
         Get
-            Return CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of componentesentidades)("gestioncacoaModel.FK_componentesentidades_entidades", "componentesentidades")
+            Return CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of componentesentidades)("gestioncacoaModel.FK_componentesentidades_entidades", "componentesentidades")
         End Get
-        Set(ByVal value As System.Data.Objects.DataClasses.EntityCollection(Of componentesentidades))
+        Set(ByVal value As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of componentesentidades))
             If (Not (value) Is Nothing) Then
-                CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of componentesentidades)("gestioncacoaModel.FK_componentesentidades_entidades", "componentesentidades", value)
+                CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of componentesentidades)("gestioncacoaModel.FK_componentesentidades_entidades", "componentesentidades", value)
             End If
         End Set
     End Property
@@ -616,14 +616,14 @@ Public Class entidades
     <System.Xml.Serialization.XmlIgnoreAttribute(), _
      System.Xml.Serialization.SoapIgnoreAttribute(), _
      System.Runtime.Serialization.DataMemberAttribute(), _
-     System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "destinatariosregistrosalida_entidades", "destinatariosregistrosalida")> _
-    Public Property destinatariosregistrosalida() As System.Data.Objects.DataClasses.EntityCollection(Of destinatariosregistrosalida)
+     System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "destinatariosregistrosalida_entidades", "destinatariosregistrosalida")> _
+    Public Property destinatariosregistrosalida() As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of destinatariosregistrosalida)
         Get
-            Return CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of destinatariosregistrosalida)("gestioncacoaModel.destinatariosregistrosalida_entidades", "destinatariosregistrosalida")
+            Return CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of destinatariosregistrosalida)("gestioncacoaModel.destinatariosregistrosalida_entidades", "destinatariosregistrosalida")
         End Get
-        Set(ByVal value As System.Data.Objects.DataClasses.EntityCollection(Of destinatariosregistrosalida))
+        Set(ByVal value As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of destinatariosregistrosalida))
             If (Not (value) Is Nothing) Then
-                CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of destinatariosregistrosalida)("gestioncacoaModel.destinatariosregistrosalida_entidades", "destinatariosregistrosalida", value)
+                CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of destinatariosregistrosalida)("gestioncacoaModel.destinatariosregistrosalida_entidades", "destinatariosregistrosalida", value)
             End If
         End Set
     End Property
@@ -631,14 +631,14 @@ Public Class entidades
     <System.Xml.Serialization.XmlIgnoreAttribute(), _
      System.Xml.Serialization.SoapIgnoreAttribute(), _
      System.Runtime.Serialization.DataMemberAttribute(), _
-     System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "destinatariostiposregistrosalida_entidades", "destinatariostiposregistrosalida")> _
-    Public Property destinatariostiposregistrosalida() As System.Data.Objects.DataClasses.EntityCollection(Of destinatariostiposregistrosalida)
+     System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "destinatariostiposregistrosalida_entidades", "destinatariostiposregistrosalida")> _
+    Public Property destinatariostiposregistrosalida() As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of destinatariostiposregistrosalida)
         Get
-            Return CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of destinatariostiposregistrosalida)("gestioncacoaModel.destinatariostiposregistrosalida_entidades", "destinatariostiposregistrosalida")
+            Return CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of destinatariostiposregistrosalida)("gestioncacoaModel.destinatariostiposregistrosalida_entidades", "destinatariostiposregistrosalida")
         End Get
-        Set(ByVal value As System.Data.Objects.DataClasses.EntityCollection(Of destinatariostiposregistrosalida))
+        Set(ByVal value As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of destinatariostiposregistrosalida))
             If (Not (value) Is Nothing) Then
-                CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of destinatariostiposregistrosalida)("gestioncacoaModel.destinatariostiposregistrosalida_entidades", "destinatariostiposregistrosalida", value)
+                CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of destinatariostiposregistrosalida)("gestioncacoaModel.destinatariostiposregistrosalida_entidades", "destinatariostiposregistrosalida", value)
             End If
         End Set
     End Property
@@ -646,25 +646,25 @@ Public Class entidades
     <System.Xml.Serialization.XmlIgnoreAttribute(), _
      System.Xml.Serialization.SoapIgnoreAttribute(), _
      System.Runtime.Serialization.DataMemberAttribute(), _
-     System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_entidades_tipodomicilio_enumeracion", "enumeraciones")> _
+     System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_entidades_tipodomicilio_enumeracion", "enumeraciones")> _
     Public Property enumeraciones() As enumeraciones
         Get
-            Return CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestioncacoaModel.FK_entidades_tipodomicilio_enumeracion", "enumeraciones").Value
+            Return CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestioncacoaModel.FK_entidades_tipodomicilio_enumeracion", "enumeraciones").Value
         End Get
         Set(ByVal value As enumeraciones)
-            CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestioncacoaModel.FK_entidades_tipodomicilio_enumeracion", "enumeraciones").Value = value
+            CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestioncacoaModel.FK_entidades_tipodomicilio_enumeracion", "enumeraciones").Value = value
         End Set
     End Property
 
     <System.ComponentModel.BrowsableAttribute(False), _
      System.Runtime.Serialization.DataMemberAttribute()> _
-    Public Property enumeracionesReference() As System.Data.Objects.DataClasses.EntityReference(Of enumeraciones)
+    Public Property enumeracionesReference() As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of enumeraciones)
         Get
-            Return CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestioncacoaModel.FK_entidades_tipodomicilio_enumeracion", "enumeraciones")
+            Return CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestioncacoaModel.FK_entidades_tipodomicilio_enumeracion", "enumeraciones")
         End Get
-        Set(ByVal value As System.Data.Objects.DataClasses.EntityReference(Of enumeraciones))
+        Set(ByVal value As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of enumeraciones))
             If (Not (value) Is Nothing) Then
-                CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of enumeraciones)("gestioncacoaModel.FK_entidades_tipodomicilio_enumeracion", "enumeraciones", value)
+                CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of enumeraciones)("gestioncacoaModel.FK_entidades_tipodomicilio_enumeracion", "enumeraciones", value)
             End If
         End Set
     End Property
@@ -672,14 +672,14 @@ Public Class entidades
     <System.Xml.Serialization.XmlIgnoreAttribute(), _
      System.Xml.Serialization.SoapIgnoreAttribute(), _
      System.Runtime.Serialization.DataMemberAttribute(), _
-     System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "remitentesregistroentrada_entidades", "remitentesregistroentrada")> _
-    Public Property remitentesregistroentrada() As System.Data.Objects.DataClasses.EntityCollection(Of remitentesregistroentrada)
+     System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "remitentesregistroentrada_entidades", "remitentesregistroentrada")> _
+    Public Property remitentesregistroentrada() As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of remitentesregistroentrada)
         Get
-            Return CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of remitentesregistroentrada)("gestioncacoaModel.remitentesregistroentrada_entidades", "remitentesregistroentrada")
+            Return CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of remitentesregistroentrada)("gestioncacoaModel.remitentesregistroentrada_entidades", "remitentesregistroentrada")
         End Get
-        Set(ByVal value As System.Data.Objects.DataClasses.EntityCollection(Of remitentesregistroentrada))
+        Set(ByVal value As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of remitentesregistroentrada))
             If (Not (value) Is Nothing) Then
-                CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of remitentesregistroentrada)("gestioncacoaModel.remitentesregistroentrada_entidades", "remitentesregistroentrada", value)
+                CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of remitentesregistroentrada)("gestioncacoaModel.remitentesregistroentrada_entidades", "remitentesregistroentrada", value)
             End If
         End Set
     End Property
@@ -687,14 +687,14 @@ Public Class entidades
     <System.Xml.Serialization.XmlIgnoreAttribute(), _
      System.Xml.Serialization.SoapIgnoreAttribute(), _
      System.Runtime.Serialization.DataMemberAttribute(), _
-     System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "remitentestiposregistroentrada_entidades", "remitentestiposregistroentrada")> _
-    Public Property remitentestiposregistroentrada() As System.Data.Objects.DataClasses.EntityCollection(Of remitentestiposregistroentrada)
+     System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "remitentestiposregistroentrada_entidades", "remitentestiposregistroentrada")> _
+    Public Property remitentestiposregistroentrada() As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of remitentestiposregistroentrada)
         Get
-            Return CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of remitentestiposregistroentrada)("gestioncacoaModel.remitentestiposregistroentrada_entidades", "remitentestiposregistroentrada")
+            Return CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of remitentestiposregistroentrada)("gestioncacoaModel.remitentestiposregistroentrada_entidades", "remitentestiposregistroentrada")
         End Get
-        Set(ByVal value As System.Data.Objects.DataClasses.EntityCollection(Of remitentestiposregistroentrada))
+        Set(ByVal value As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of remitentestiposregistroentrada))
             If (Not (value) Is Nothing) Then
-                CType(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of remitentestiposregistroentrada)("gestioncacoaModel.remitentestiposregistroentrada_entidades", "remitentestiposregistroentrada", value)
+                CType(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of remitentestiposregistroentrada)("gestioncacoaModel.remitentestiposregistroentrada_entidades", "remitentestiposregistroentrada", value)
             End If
         End Set
     End Property

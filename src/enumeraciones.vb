@@ -1,7 +1,7 @@
 Imports System.ComponentModel
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 
 ''' <summary>
 ''' DataContract with IsReference keeps object identity when serialized, so the cycles between this

@@ -1,11 +1,11 @@
 '''<summary>
 ''' No Metadata Documentation available.
 '''</summary>
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestioncacoaModel", Name:="estadisticas"),  _
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestioncacoaModel", Name:="estadisticas"),  _
  Global.System.Serializable(),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Partial Public Class estadisticas
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
 
     #Region "Factory Method"
 
@@ -96,7 +96,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property idEstadisticas() As Global.System.Int32
         Get
@@ -120,7 +120,7 @@ Partial Public Class estadisticas
                 ReportPropertyChanging("idEstadisticas")
                 ' For this non-nullable Int32, the value is stored as passed, with no range limit
                 ' applied in this setter.
-                _idEstadisticas = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idEstadisticas")
+                _idEstadisticas = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idEstadisticas")
                 ReportPropertyChanged("idEstadisticas")
                 OnidEstadisticasChanged()
             End If
@@ -139,7 +139,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property idSimulacion() As Global.System.Double
         Get
@@ -154,7 +154,7 @@ Partial Public Class estadisticas
             ReportPropertyChanging("idSimulacion")
             ' This setter applies no range, sign or NaN check; whatever Double is passed is
             ' stored.
-            _idSimulacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idSimulacion")
+            _idSimulacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idSimulacion")
             ReportPropertyChanged("idSimulacion")
             OnidSimulacionChanged()
         End Set
@@ -168,7 +168,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteHPProduccion() As Global.System.Double
         Get
@@ -177,7 +177,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnCosteHPProduccionChanging(value)
             ReportPropertyChanging("CosteHPProduccion")
-            _CosteHPProduccion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteHPProduccion")
+            _CosteHPProduccion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteHPProduccion")
             ReportPropertyChanged("CosteHPProduccion")
             OnCosteHPProduccionChanged()
         End Set
@@ -191,7 +191,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property TasaCostesIndirectos() As Global.System.Double
         Get
@@ -200,7 +200,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnTasaCostesIndirectosChanging(value)
             ReportPropertyChanging("TasaCostesIndirectos")
-            _TasaCostesIndirectos = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TasaCostesIndirectos")
+            _TasaCostesIndirectos = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TasaCostesIndirectos")
             ReportPropertyChanged("TasaCostesIndirectos")
             OnTasaCostesIndirectosChanged()
         End Set
@@ -214,7 +214,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property TasaCostesVariable() As Global.System.Double
         Get
@@ -223,7 +223,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnTasaCostesVariableChanging(value)
             ReportPropertyChanging("TasaCostesVariable")
-            _TasaCostesVariable = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TasaCostesVariable")
+            _TasaCostesVariable = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TasaCostesVariable")
             ReportPropertyChanged("TasaCostesVariable")
             OnTasaCostesVariableChanged()
         End Set
@@ -237,7 +237,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteHP() As Global.System.Double
         Get
@@ -246,7 +246,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnCosteHPChanging(value)
             ReportPropertyChanging("CosteHP")
-            _CosteHP = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteHP")
+            _CosteHP = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteHP")
             ReportPropertyChanged("CosteHP")
             OnCosteHPChanged()
         End Set
@@ -260,7 +260,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteBruto() As Global.System.Double
         Get
@@ -269,7 +269,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnCosteBrutoChanging(value)
             ReportPropertyChanging("CosteBruto")
-            _CosteBruto = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBruto")
+            _CosteBruto = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBruto")
             ReportPropertyChanged("CosteBruto")
             OnCosteBrutoChanged()
         End Set
@@ -283,7 +283,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteFasesEstPrevio() As Global.System.Double
         Get
@@ -296,7 +296,7 @@ Partial Public Class estadisticas
             ' CosteBruto.
             OnCosteFasesEstPrevioChanging(value)
             ReportPropertyChanging("CosteFasesEstPrevio")
-            _CosteFasesEstPrevio = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteFasesEstPrevio")
+            _CosteFasesEstPrevio = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteFasesEstPrevio")
             ReportPropertyChanged("CosteFasesEstPrevio")
             OnCosteFasesEstPrevioChanged()
         End Set
@@ -310,7 +310,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteFasesPBasico() As Global.System.Double
         Get
@@ -319,7 +319,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnCosteFasesPBasicoChanging(value)
             ReportPropertyChanging("CosteFasesPBasico")
-            _CosteFasesPBasico = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteFasesPBasico")
+            _CosteFasesPBasico = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteFasesPBasico")
             ReportPropertyChanged("CosteFasesPBasico")
             OnCosteFasesPBasicoChanged()
         End Set
@@ -333,7 +333,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteFasesPEjecucion() As Global.System.Double
         Get
@@ -342,7 +342,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnCosteFasesPEjecucionChanging(value)
             ReportPropertyChanging("CosteFasesPEjecucion")
-            _CosteFasesPEjecucion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteFasesPEjecucion")
+            _CosteFasesPEjecucion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteFasesPEjecucion")
             ReportPropertyChanged("CosteFasesPEjecucion")
             OnCosteFasesPEjecucionChanged()
         End Set
@@ -356,7 +356,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteFasesDireccion() As Global.System.Double
         Get
@@ -365,7 +365,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnCosteFasesDireccionChanging(value)
             ReportPropertyChanging("CosteFasesDireccion")
-            _CosteFasesDireccion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteFasesDireccion")
+            _CosteFasesDireccion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteFasesDireccion")
             ReportPropertyChanged("CosteFasesDireccion")
             OnCosteFasesDireccionChanged()
         End Set
@@ -379,7 +379,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CostesLiquidacion() As Global.System.Double
         Get
@@ -390,7 +390,7 @@ Partial Public Class estadisticas
             ' like the other phase fields. Searches by the CosteFases pattern will miss it.
             OnCostesLiquidacionChanging(value)
             ReportPropertyChanging("CostesLiquidacion")
-            _CostesLiquidacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CostesLiquidacion")
+            _CostesLiquidacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CostesLiquidacion")
             ReportPropertyChanged("CostesLiquidacion")
             OnCostesLiquidacionChanged()
         End Set
@@ -404,7 +404,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteBrutoEstPrevio() As Global.System.Double
         Get
@@ -413,7 +413,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnCosteBrutoEstPrevioChanging(value)
             ReportPropertyChanging("CosteBrutoEstPrevio")
-            _CosteBrutoEstPrevio = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoEstPrevio")
+            _CosteBrutoEstPrevio = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoEstPrevio")
             ReportPropertyChanged("CosteBrutoEstPrevio")
             OnCosteBrutoEstPrevioChanged()
         End Set
@@ -427,7 +427,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteBrutoPBasico() As Global.System.Double
         Get
@@ -436,7 +436,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnCosteBrutoPBasicoChanging(value)
             ReportPropertyChanging("CosteBrutoPBasico")
-            _CosteBrutoPBasico = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoPBasico")
+            _CosteBrutoPBasico = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoPBasico")
             ReportPropertyChanged("CosteBrutoPBasico")
             OnCosteBrutoPBasicoChanged()
         End Set
@@ -450,7 +450,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteBrutoPEjecucion() As Global.System.Double
         Get
@@ -459,7 +459,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnCosteBrutoPEjecucionChanging(value)
             ReportPropertyChanging("CosteBrutoPEjecucion")
-            _CosteBrutoPEjecucion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoPEjecucion")
+            _CosteBrutoPEjecucion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoPEjecucion")
             ReportPropertyChanged("CosteBrutoPEjecucion")
             OnCosteBrutoPEjecucionChanged()
         End Set
@@ -473,7 +473,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteBrutoDireccion() As Global.System.Double
         Get
@@ -482,7 +482,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnCosteBrutoDireccionChanging(value)
             ReportPropertyChanging("CosteBrutoDireccion")
-            _CosteBrutoDireccion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoDireccion")
+            _CosteBrutoDireccion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoDireccion")
             ReportPropertyChanged("CosteBrutoDireccion")
             OnCosteBrutoDireccionChanged()
         End Set
@@ -496,7 +496,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteBrutoLiquidacion() As Global.System.Double
         Get
@@ -505,7 +505,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnCosteBrutoLiquidacionChanging(value)
             ReportPropertyChanging("CosteBrutoLiquidacion")
-            _CosteBrutoLiquidacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoLiquidacion")
+            _CosteBrutoLiquidacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoLiquidacion")
             ReportPropertyChanged("CosteBrutoLiquidacion")
             OnCosteBrutoLiquidacionChanged()
         End Set
@@ -519,7 +519,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteBrutoAcuEstPrevio() As Global.System.Double
         Get
@@ -528,7 +528,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnCosteBrutoAcuEstPrevioChanging(value)
             ReportPropertyChanging("CosteBrutoAcuEstPrevio")
-            _CosteBrutoAcuEstPrevio = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoAcuEstPrevio")
+            _CosteBrutoAcuEstPrevio = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoAcuEstPrevio")
             ReportPropertyChanged("CosteBrutoAcuEstPrevio")
             OnCosteBrutoAcuEstPrevioChanged()
         End Set
@@ -542,7 +542,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteBrutoAcuPBasico() As Global.System.Double
         Get
@@ -551,7 +551,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnCosteBrutoAcuPBasicoChanging(value)
             ReportPropertyChanging("CosteBrutoAcuPBasico")
-            _CosteBrutoAcuPBasico = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoAcuPBasico")
+            _CosteBrutoAcuPBasico = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoAcuPBasico")
             ReportPropertyChanged("CosteBrutoAcuPBasico")
             OnCosteBrutoAcuPBasicoChanged()
         End Set
@@ -565,7 +565,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteBrutoAcuPEjecucion() As Global.System.Double
         Get
@@ -574,7 +574,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnCosteBrutoAcuPEjecucionChanging(value)
             ReportPropertyChanging("CosteBrutoAcuPEjecucion")
-            _CosteBrutoAcuPEjecucion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoAcuPEjecucion")
+            _CosteBrutoAcuPEjecucion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoAcuPEjecucion")
             ReportPropertyChanged("CosteBrutoAcuPEjecucion")
             OnCosteBrutoAcuPEjecucionChanged()
         End Set
@@ -588,7 +588,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteBrutoAcuDireccion() As Global.System.Double
         Get
@@ -597,7 +597,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnCosteBrutoAcuDireccionChanging(value)
             ReportPropertyChanging("CosteBrutoAcuDireccion")
-            _CosteBrutoAcuDireccion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoAcuDireccion")
+            _CosteBrutoAcuDireccion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoAcuDireccion")
             ReportPropertyChanged("CosteBrutoAcuDireccion")
             OnCosteBrutoAcuDireccionChanged()
         End Set
@@ -611,7 +611,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteBrutoAcuLiquidacion() As Global.System.Double
         Get
@@ -620,7 +620,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnCosteBrutoAcuLiquidacionChanging(value)
             ReportPropertyChanging("CosteBrutoAcuLiquidacion")
-            _CosteBrutoAcuLiquidacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoAcuLiquidacion")
+            _CosteBrutoAcuLiquidacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteBrutoAcuLiquidacion")
             ReportPropertyChanged("CosteBrutoAcuLiquidacion")
             OnCosteBrutoAcuLiquidacionChanged()
         End Set
@@ -634,7 +634,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CostesEncargo() As Global.System.Double
         Get
@@ -645,7 +645,7 @@ Partial Public Class estadisticas
             ' one letter. Setting one never touches the other.
             OnCostesEncargoChanging(value)
             ReportPropertyChanging("CostesEncargo")
-            _CostesEncargo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CostesEncargo")
+            _CostesEncargo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CostesEncargo")
             ReportPropertyChanged("CostesEncargo")
             OnCostesEncargoChanged()
         End Set
@@ -659,7 +659,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property BeneficioEncargo() As Global.System.Double
         Get
@@ -668,7 +668,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnBeneficioEncargoChanging(value)
             ReportPropertyChanging("BeneficioEncargo")
-            _BeneficioEncargo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "BeneficioEncargo")
+            _BeneficioEncargo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "BeneficioEncargo")
             ReportPropertyChanged("BeneficioEncargo")
             OnBeneficioEncargoChanged()
         End Set
@@ -682,7 +682,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property PrecioTotalEncargo() As Global.System.Double
         Get
@@ -693,7 +693,7 @@ Partial Public Class estadisticas
             ' BeneficioEncargo, so changing those does not update it.
             OnPrecioTotalEncargoChanging(value)
             ReportPropertyChanging("PrecioTotalEncargo")
-            _PrecioTotalEncargo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "PrecioTotalEncargo")
+            _PrecioTotalEncargo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "PrecioTotalEncargo")
             ReportPropertyChanged("PrecioTotalEncargo")
             OnPrecioTotalEncargoChanged()
         End Set
@@ -707,7 +707,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property simplificada() As Global.System.Boolean
         Get
@@ -718,7 +718,7 @@ Partial Public Class estadisticas
             ' always holds True or False.
             OnsimplificadaChanging(value)
             ReportPropertyChanging("simplificada")
-            _simplificada = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "simplificada")
+            _simplificada = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "simplificada")
             ReportPropertyChanged("simplificada")
             OnsimplificadaChanged()
         End Set
@@ -732,7 +732,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property HorasTotales() As Global.System.Double
         Get
@@ -741,7 +741,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnHorasTotalesChanging(value)
             ReportPropertyChanging("HorasTotales")
-            _HorasTotales = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "HorasTotales")
+            _HorasTotales = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "HorasTotales")
             ReportPropertyChanged("HorasTotales")
             OnHorasTotalesChanged()
         End Set
@@ -755,7 +755,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteTotal() As Global.System.Double
         Get
@@ -764,7 +764,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnCosteTotalChanging(value)
             ReportPropertyChanging("CosteTotal")
-            _CosteTotal = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteTotal")
+            _CosteTotal = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteTotal")
             ReportPropertyChanged("CosteTotal")
             OnCosteTotalChanged()
         End Set
@@ -778,7 +778,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CosteEncargo() As Global.System.Double
         Get
@@ -787,7 +787,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnCosteEncargoChanging(value)
             ReportPropertyChanging("CosteEncargo")
-            _CosteEncargo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteEncargo")
+            _CosteEncargo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "CosteEncargo")
             ReportPropertyChanged("CosteEncargo")
             OnCosteEncargoChanged()
         End Set
@@ -801,7 +801,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Proyecto() As Global.System.Double
         Get
@@ -810,7 +810,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnProyectoChanging(value)
             ReportPropertyChanging("Proyecto")
-            _Proyecto = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Proyecto")
+            _Proyecto = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Proyecto")
             ReportPropertyChanged("Proyecto")
             OnProyectoChanged()
         End Set
@@ -824,7 +824,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Direccion() As Global.System.Double
         Get
@@ -833,7 +833,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnDireccionChanging(value)
             ReportPropertyChanging("Direccion")
-            _Direccion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Direccion")
+            _Direccion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Direccion")
             ReportPropertyChanged("Direccion")
             OnDireccionChanged()
         End Set
@@ -847,7 +847,7 @@ Partial Public Class estadisticas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property BaseLic() As Global.System.Double
         Get
@@ -856,7 +856,7 @@ Partial Public Class estadisticas
         Set(ByVal value As Global.System.Double)
             OnBaseLicChanging(value)
             ReportPropertyChanging("BaseLic")
-            _BaseLic = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "BaseLic")
+            _BaseLic = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "BaseLic")
             ReportPropertyChanged("BaseLic")
             OnBaseLicChanged()
         End Set
@@ -877,8 +877,8 @@ Partial Public Class estadisticas
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(), _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(), _
      Global.System.Runtime.Serialization.DataMemberAttribute(), _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "estadisticascargatrabajo_estadisticas", "estadisticascargatrabajo")> _
-    Public Property estadisticascargatrabajo() As Global.System.Data.Objects.DataClasses.EntityCollection(Of estadisticascargatrabajo)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "estadisticascargatrabajo_estadisticas", "estadisticascargatrabajo")> _
+    Public Property estadisticascargatrabajo() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of estadisticascargatrabajo)
         Get
             ' The relationship name and role strings must match the association in the model
             ' exactly. A mismatch compiles but fails when the property is first used. Adding a row
@@ -886,15 +886,15 @@ Partial Public Class estadisticas
             ' is skipped by the XML and SOAP serializers and travels only through the data
             ' contract. IsReference on both classes lets each row's pointer back to this object be
             ' written as a reference instead of looping.
-            Return DirectCast(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of estadisticascargatrabajo)("gestioncacoaModel.estadisticascargatrabajo_estadisticas", "estadisticascargatrabajo")
+            Return DirectCast(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of estadisticascargatrabajo)("gestioncacoaModel.estadisticascargatrabajo_estadisticas", "estadisticascargatrabajo")
         End Get
-        Set(ByVal value As Global.System.Data.Objects.DataClasses.EntityCollection(Of estadisticascargatrabajo))
+        Set(ByVal value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of estadisticascargatrabajo))
             ' Nothing is ignored, so a serializer that supplies no collection keeps the current
             ' one. The framework refuses to initialize a collection that is already initialized
             ' with related rows. Use this setter only to restore a deserialized graph. Add or
             ' remove rows through the getter instead.
             If (Not value Is Nothing) Then
-                DirectCast(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of estadisticascargatrabajo)("gestioncacoaModel.estadisticascargatrabajo_estadisticas", "estadisticascargatrabajo", value)
+                DirectCast(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of estadisticascargatrabajo)("gestioncacoaModel.estadisticascargatrabajo_estadisticas", "estadisticascargatrabajo", value)
             End If
         End Set
     End Property

@@ -1,11 +1,11 @@
 '''<summary>
 ''' No Metadata Documentation available.
 '''</summary>
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestioncacoaModel", Name:="estadisticascargatrabajo"),  _
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestioncacoaModel", Name:="estadisticascargatrabajo"),  _
  Global.System.Serializable(),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Partial Public Class estadisticascargatrabajo
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
 
     #Region "Factory Method"
 
@@ -51,7 +51,7 @@ Partial Public Class estadisticascargatrabajo
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property idestadisticascargatrabajo() As Global.System.Int32
         Get
@@ -65,7 +65,7 @@ Partial Public Class estadisticascargatrabajo
             If _idestadisticascargatrabajo <> value Then
                 OnidestadisticascargatrabajoChanging(value)
                 ReportPropertyChanging("idestadisticascargatrabajo")
-                _idestadisticascargatrabajo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idestadisticascargatrabajo")
+                _idestadisticascargatrabajo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idestadisticascargatrabajo")
                 ReportPropertyChanged("idestadisticascargatrabajo")
                 OnidestadisticascargatrabajoChanged()
             End If
@@ -80,7 +80,7 @@ Partial Public Class estadisticascargatrabajo
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property idEstadisticas() As Global.System.Int32
         Get
@@ -91,7 +91,7 @@ Partial Public Class estadisticascargatrabajo
             ' the key above it has no equality check, so reassigning it always reports a change.
             OnidEstadisticasChanging(value)
             ReportPropertyChanging("idEstadisticas")
-            _idEstadisticas = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idEstadisticas")
+            _idEstadisticas = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idEstadisticas")
             ReportPropertyChanged("idEstadisticas")
             OnidEstadisticasChanged()
         End Set
@@ -105,7 +105,7 @@ Partial Public Class estadisticascargatrabajo
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Codigo() As Global.System.String
         Get
@@ -119,7 +119,7 @@ Partial Public Class estadisticascargatrabajo
             ' OnCodigoChanging and ReportPropertyChanging have already run when Nothing is
             ' rejected, so a rejected assignment leaves a Changing notification with no matching
             ' Changed.
-            _Codigo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, False, "Codigo")
+            _Codigo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, False, "Codigo")
             ReportPropertyChanged("Codigo")
             OnCodigoChanged()
         End Set
@@ -133,7 +133,7 @@ Partial Public Class estadisticascargatrabajo
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FormulaA() As Global.System.Double
         Get
@@ -144,7 +144,7 @@ Partial Public Class estadisticascargatrabajo
             ReportPropertyChanging("FormulaA")
             ' FormulaA, FormulaB and FormulaC are stored coefficients only; no formula is
             ' evaluated in this class.
-            _FormulaA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FormulaA")
+            _FormulaA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FormulaA")
             ReportPropertyChanged("FormulaA")
             OnFormulaAChanged()
         End Set
@@ -158,7 +158,7 @@ Partial Public Class estadisticascargatrabajo
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FormulaB() As Global.System.Double
         Get
@@ -167,7 +167,7 @@ Partial Public Class estadisticascargatrabajo
         Set(ByVal value As Global.System.Double)
             OnFormulaBChanging(value)
             ReportPropertyChanging("FormulaB")
-            _FormulaB = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FormulaB")
+            _FormulaB = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FormulaB")
             ReportPropertyChanged("FormulaB")
             OnFormulaBChanged()
         End Set
@@ -181,7 +181,7 @@ Partial Public Class estadisticascargatrabajo
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FormulaC() As Global.System.Double
         Get
@@ -190,7 +190,7 @@ Partial Public Class estadisticascargatrabajo
         Set(ByVal value As Global.System.Double)
             OnFormulaCChanging(value)
             ReportPropertyChanging("FormulaC")
-            _FormulaC = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FormulaC")
+            _FormulaC = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FormulaC")
             ReportPropertyChanged("FormulaC")
             OnFormulaCChanged()
         End Set
@@ -204,7 +204,7 @@ Partial Public Class estadisticascargatrabajo
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Limite() As Global.System.Double
         Get
@@ -215,7 +215,7 @@ Partial Public Class estadisticascargatrabajo
             ' the other.
             OnLimiteChanging(value)
             ReportPropertyChanging("Limite")
-            _Limite = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Limite")
+            _Limite = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Limite")
             ReportPropertyChanged("Limite")
             OnLimiteChanged()
         End Set
@@ -229,7 +229,7 @@ Partial Public Class estadisticascargatrabajo
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property ValorMaximo() As Global.System.Double
         Get
@@ -238,7 +238,7 @@ Partial Public Class estadisticascargatrabajo
         Set(ByVal value As Global.System.Double)
             OnValorMaximoChanging(value)
             ReportPropertyChanging("ValorMaximo")
-            _ValorMaximo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "ValorMaximo")
+            _ValorMaximo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "ValorMaximo")
             ReportPropertyChanged("ValorMaximo")
             OnValorMaximoChanged()
         End Set
@@ -252,7 +252,7 @@ Partial Public Class estadisticascargatrabajo
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property simplificada() As Global.System.Boolean
         Get
@@ -261,7 +261,7 @@ Partial Public Class estadisticascargatrabajo
         Set(ByVal value As Global.System.Boolean)
             OnsimplificadaChanging(value)
             ReportPropertyChanging("simplificada")
-            _simplificada = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "simplificada")
+            _simplificada = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "simplificada")
             ReportPropertyChanged("simplificada")
             OnsimplificadaChanged()
         End Set
@@ -275,7 +275,7 @@ Partial Public Class estadisticascargatrabajo
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property superficie() As Global.System.Double
         Get
@@ -284,7 +284,7 @@ Partial Public Class estadisticascargatrabajo
         Set(ByVal value As Global.System.Double)
             OnsuperficieChanging(value)
             ReportPropertyChanging("superficie")
-            _superficie = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "superficie")
+            _superficie = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "superficie")
             ReportPropertyChanged("superficie")
             OnsuperficieChanged()
         End Set
@@ -298,7 +298,7 @@ Partial Public Class estadisticascargatrabajo
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property indice() As Global.System.Double
         Get
@@ -307,7 +307,7 @@ Partial Public Class estadisticascargatrabajo
         Set(ByVal value As Global.System.Double)
             OnindiceChanging(value)
             ReportPropertyChanging("indice")
-            _indice = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "indice")
+            _indice = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "indice")
             ReportPropertyChanged("indice")
             OnindiceChanged()
         End Set
@@ -321,7 +321,7 @@ Partial Public Class estadisticascargatrabajo
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property hpUsos() As Global.System.Double
         Get
@@ -330,7 +330,7 @@ Partial Public Class estadisticascargatrabajo
         Set(ByVal value As Global.System.Double)
             OnhpUsosChanging(value)
             ReportPropertyChanging("hpUsos")
-            _hpUsos = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "hpUsos")
+            _hpUsos = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "hpUsos")
             ReportPropertyChanged("hpUsos")
             OnhpUsosChanged()
         End Set
@@ -351,16 +351,16 @@ Partial Public Class estadisticascargatrabajo
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(), _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(), _
      Global.System.Runtime.Serialization.DataMemberAttribute(), _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "estadisticascargatrabajo_estadisticas", "estadisticas")> _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "estadisticascargatrabajo_estadisticas", "estadisticas")> _
     Public Property estadisticas() As estadisticas
         Get
             ' Value is Nothing while no parent is linked or loaded. Setting a parent also adds
             ' this row to that parent's estadisticascargatrabajo collection, and setting Nothing
             ' removes the link.
-            Return DirectCast(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of estadisticas)("gestioncacoaModel.estadisticascargatrabajo_estadisticas", "estadisticas").Value
+            Return DirectCast(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of estadisticas)("gestioncacoaModel.estadisticascargatrabajo_estadisticas", "estadisticas").Value
         End Get
         Set(ByVal value As estadisticas)
-            DirectCast(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of estadisticas)("gestioncacoaModel.estadisticascargatrabajo_estadisticas", "estadisticas").Value = value
+            DirectCast(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of estadisticas)("gestioncacoaModel.estadisticascargatrabajo_estadisticas", "estadisticas").Value = value
         End Set
     End Property
     '''<summary>
@@ -368,18 +368,18 @@ Partial Public Class estadisticascargatrabajo
     '''</summary>
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property estadisticasReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of estadisticas)
+    Public Property estadisticasReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of estadisticas)
         Get
             ' Exposes the EntityReference itself, for example to load the parent or to read its
             ' key. It is hidden from designers but still carried as a data member, so the link
             ' survives data contract serialization.
-            Return DirectCast(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of estadisticas)("gestioncacoaModel.estadisticascargatrabajo_estadisticas", "estadisticas")
+            Return DirectCast(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of estadisticas)("gestioncacoaModel.estadisticascargatrabajo_estadisticas", "estadisticas")
         End Get
-        Set(ByVal value As Global.System.Data.Objects.DataClasses.EntityReference(Of estadisticas))
+        Set(ByVal value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of estadisticas))
             ' Nothing is ignored. The framework refuses to re-initialize a reference that has
             ' already been initialized, so use this setter only to restore a deserialized graph.
             If (Not value Is Nothing) Then
-                DirectCast(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of estadisticas)("gestioncacoaModel.estadisticascargatrabajo_estadisticas", "estadisticas", value)
+                DirectCast(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of estadisticas)("gestioncacoaModel.estadisticascargatrabajo_estadisticas", "estadisticas", value)
             End If
         End Set
     End Property

@@ -1,6 +1,6 @@
 Imports System
-Imports System.Data.Objects
-Imports System.Data.EntityClient
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.EntityClient
 Imports System.ComponentModel
 Imports System.Linq
 

@@ -1,8 +1,8 @@
 <Global.System.Serializable(),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestioncacoaModel", Name:="comentarios"),  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestioncacoaModel", Name:="comentarios"),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class comentarios
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     '''<summary>
     '''Crear un nuevo objeto comentarios.
@@ -20,7 +20,7 @@ Public Class comentarios
         Return comentarios
     End Function
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idComentario() As Integer
         Get
@@ -29,14 +29,14 @@ Public Class comentarios
         Set
             If (Me._idComentario <> value) Then
                 Me.ReportPropertyChanging("idComentario")
-                Me._idComentario = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idComentario")
+                Me._idComentario = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idComentario")
                 Me.ReportPropertyChanged("idComentario")
             End If
         End Set
     End Property
     Private _idComentario As Integer
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property codigo() As String
         Get
@@ -44,13 +44,13 @@ Public Class comentarios
         End Get
         Set
             Me.ReportPropertyChanging("codigo")
-            Me._codigo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false, "codigo")
+            Me._codigo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, false, "codigo")
             Me.ReportPropertyChanged("codigo")
         End Set
     End Property
     Private _codigo As String
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property texto() As String
         Get
@@ -58,13 +58,13 @@ Public Class comentarios
         End Get
         Set
             Me.ReportPropertyChanging("texto")
-            Me._texto = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false, "texto")
+            Me._texto = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, false, "texto")
             Me.ReportPropertyChanged("texto")
         End Set
     End Property
     Private _texto As String
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property simplificada() As Boolean
         Get
@@ -72,7 +72,7 @@ Public Class comentarios
         End Get
         Set
             Me.ReportPropertyChanging("simplificada")
-            Me._simplificada = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "simplificada")
+            Me._simplificada = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "simplificada")
             Me.ReportPropertyChanged("simplificada")
         End Set
     End Property
@@ -81,10 +81,10 @@ Public Class comentarios
 End Class
 
 <Global.System.Serializable(),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestioncacoaModel", Name:="componentesentidades"),  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestioncacoaModel", Name:="componentesentidades"),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class componentesentidades
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     '''<summary>
     '''Crear un nuevo objeto componentesentidades.
@@ -96,7 +96,7 @@ Public Class componentesentidades
         Return componentesentidades
     End Function
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idComponente() As Integer
         Get
@@ -105,14 +105,14 @@ Public Class componentesentidades
         Set
             If (Me._idComponente <> value) Then
                 Me.ReportPropertyChanging("idComponente")
-                Me._idComponente = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idComponente")
+                Me._idComponente = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idComponente")
                 Me.ReportPropertyChanged("idComponente")
             End If
         End Set
     End Property
     Private _idComponente As Integer
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property DepartamentoOPersona() As String
         Get
@@ -120,13 +120,13 @@ Public Class componentesentidades
         End Get
         Set
             Me.ReportPropertyChanging("DepartamentoOPersona")
-            Me._DepartamentoOPersona = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DepartamentoOPersona")
+            Me._DepartamentoOPersona = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DepartamentoOPersona")
             Me.ReportPropertyChanged("DepartamentoOPersona")
         End Set
     End Property
     Private _DepartamentoOPersona As String
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idEntidad() As Global.System.Nullable(Of Integer)
         Get
@@ -134,13 +134,13 @@ Public Class componentesentidades
         End Get
         Set
             Me.ReportPropertyChanging("idEntidad")
-            Me._idEntidad = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idEntidad")
+            Me._idEntidad = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idEntidad")
             Me.ReportPropertyChanged("idEntidad")
         End Set
     End Property
     Private _idEntidad As Global.System.Nullable(Of Integer)
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property CorreoElectronico() As String
         Get
@@ -148,13 +148,13 @@ Public Class componentesentidades
         End Get
         Set
             Me.ReportPropertyChanging("CorreoElectronico")
-            Me._CorreoElectronico = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CorreoElectronico")
+            Me._CorreoElectronico = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CorreoElectronico")
             Me.ReportPropertyChanged("CorreoElectronico")
         End Set
     End Property
     Private _CorreoElectronico As String
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Telefono() As String
         Get
@@ -162,13 +162,13 @@ Public Class componentesentidades
         End Get
         Set
             Me.ReportPropertyChanging("Telefono")
-            Me._Telefono = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Telefono")
+            Me._Telefono = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Telefono")
             Me.ReportPropertyChanged("Telefono")
         End Set
     End Property
     Private _Telefono As String
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FechaBaja() As Global.System.Nullable(Of Date)
         Get
@@ -176,7 +176,7 @@ Public Class componentesentidades
         End Get
         Set
             Me.ReportPropertyChanging("FechaBaja")
-            Me._FechaBaja = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaBaja")
+            Me._FechaBaja = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaBaja")
             Me.ReportPropertyChanged("FechaBaja")
         End Set
     End Property
@@ -185,14 +185,14 @@ Public Class componentesentidades
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "destinatariosregistrosalida_componentesentidades", "destinatariosregistrosalida")>  _
-    Public Property destinatariosregistrosalida() As Global.System.Data.Objects.DataClasses.EntityCollection(Of destinatariosregistrosalida)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "destinatariosregistrosalida_componentesentidades", "destinatariosregistrosalida")>  _
+    Public Property destinatariosregistrosalida() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of destinatariosregistrosalida)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of destinatariosregistrosalida)("gestioncacoaModel.destinatariosregistrosalida_componentesentidades", "destinatariosregistrosalida")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of destinatariosregistrosalida)("gestioncacoaModel.destinatariosregistrosalida_componentesentidades", "destinatariosregistrosalida")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of destinatariosregistrosalida)("gestioncacoaModel.destinatariosregistrosalida_componentesentidades", "destinatariosregistrosalida", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of destinatariosregistrosalida)("gestioncacoaModel.destinatariosregistrosalida_componentesentidades", "destinatariosregistrosalida", value)
             End If
         End Set
     End Property
@@ -200,14 +200,14 @@ Public Class componentesentidades
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "destinatariostiposregistrosalida_componentesentidades", "destinatariostiposregistrosalida")>  _
-    Public Property destinatariostiposregistrosalida() As Global.System.Data.Objects.DataClasses.EntityCollection(Of destinatariostiposregistrosalida)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "destinatariostiposregistrosalida_componentesentidades", "destinatariostiposregistrosalida")>  _
+    Public Property destinatariostiposregistrosalida() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of destinatariostiposregistrosalida)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of destinatariostiposregistrosalida)("gestioncacoaModel.destinatariostiposregistrosalida_componentesentidades", "destinatariostiposregistrosalida")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of destinatariostiposregistrosalida)("gestioncacoaModel.destinatariostiposregistrosalida_componentesentidades", "destinatariostiposregistrosalida")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of destinatariostiposregistrosalida)("gestioncacoaModel.destinatariostiposregistrosalida_componentesentidades", "destinatariostiposregistrosalida", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of destinatariostiposregistrosalida)("gestioncacoaModel.destinatariostiposregistrosalida_componentesentidades", "destinatariostiposregistrosalida", value)
             End If
         End Set
     End Property
@@ -215,25 +215,25 @@ Public Class componentesentidades
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_componentesentidades_entidades", "entidades")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_componentesentidades_entidades", "entidades")>  _
     Public Property entidades() As entidades
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of entidades)("gestioncacoaModel.FK_componentesentidades_entidades", "entidades").Value
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of entidades)("gestioncacoaModel.FK_componentesentidades_entidades", "entidades").Value
         End Get
         Set
-            CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of entidades)("gestioncacoaModel.FK_componentesentidades_entidades", "entidades").Value = value
+            CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of entidades)("gestioncacoaModel.FK_componentesentidades_entidades", "entidades").Value = value
         End Set
     End Property
     
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property entidadesReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of entidades)
+    Public Property entidadesReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of entidades)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of entidades)("gestioncacoaModel.FK_componentesentidades_entidades", "entidades")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of entidades)("gestioncacoaModel.FK_componentesentidades_entidades", "entidades")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of entidades)("gestioncacoaModel.FK_componentesentidades_entidades", "entidades", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of entidades)("gestioncacoaModel.FK_componentesentidades_entidades", "entidades", value)
             End If
         End Set
     End Property
@@ -241,14 +241,14 @@ Public Class componentesentidades
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "remitentesregistroentrada_componentesentidades", "remitentesregistroentrada")>  _
-    Public Property remitentesregistroentrada() As Global.System.Data.Objects.DataClasses.EntityCollection(Of remitentesregistroentrada)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "remitentesregistroentrada_componentesentidades", "remitentesregistroentrada")>  _
+    Public Property remitentesregistroentrada() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of remitentesregistroentrada)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of remitentesregistroentrada)("gestioncacoaModel.remitentesregistroentrada_componentesentidades", "remitentesregistroentrada")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of remitentesregistroentrada)("gestioncacoaModel.remitentesregistroentrada_componentesentidades", "remitentesregistroentrada")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of remitentesregistroentrada)("gestioncacoaModel.remitentesregistroentrada_componentesentidades", "remitentesregistroentrada", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of remitentesregistroentrada)("gestioncacoaModel.remitentesregistroentrada_componentesentidades", "remitentesregistroentrada", value)
             End If
         End Set
     End Property
@@ -256,14 +256,14 @@ Public Class componentesentidades
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "remitentestiposregistroentrada_componentesentidades", "remitentestiposregistroentrada")>  _
-    Public Property remitentestiposregistroentrada() As Global.System.Data.Objects.DataClasses.EntityCollection(Of remitentestiposregistroentrada)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "remitentestiposregistroentrada_componentesentidades", "remitentestiposregistroentrada")>  _
+    Public Property remitentestiposregistroentrada() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of remitentestiposregistroentrada)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of remitentestiposregistroentrada)("gestioncacoaModel.remitentestiposregistroentrada_componentesentidades", "remitentestiposregistroentrada")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of remitentestiposregistroentrada)("gestioncacoaModel.remitentestiposregistroentrada_componentesentidades", "remitentestiposregistroentrada")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of remitentestiposregistroentrada)("gestioncacoaModel.remitentestiposregistroentrada_componentesentidades", "remitentestiposregistroentrada", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of remitentestiposregistroentrada)("gestioncacoaModel.remitentestiposregistroentrada_componentesentidades", "remitentestiposregistroentrada", value)
             End If
         End Set
     End Property
@@ -271,10 +271,10 @@ Public Class componentesentidades
 End Class
 
 <Global.System.Serializable(),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestioncacoaModel", Name:="cuentascorreo"),  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestioncacoaModel", Name:="cuentascorreo"),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class cuentascorreo
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     '''<summary>
     '''Crear un nuevo objeto cuentascorreo.
@@ -288,7 +288,7 @@ Public Class cuentascorreo
         Return cuentascorreo
     End Function
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idCuenta() As Integer
         Get
@@ -297,14 +297,14 @@ Public Class cuentascorreo
         Set
             If (Me._idCuenta <> value) Then
                 Me.ReportPropertyChanging("idCuenta")
-                Me._idCuenta = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCuenta")
+                Me._idCuenta = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCuenta")
                 Me.ReportPropertyChanged("idCuenta")
             End If
         End Set
     End Property
     Private _idCuenta As Integer
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Codigo() As String
         Get
@@ -312,13 +312,13 @@ Public Class cuentascorreo
         End Get
         Set
             Me.ReportPropertyChanging("Codigo")
-            Me._Codigo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Codigo")
+            Me._Codigo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Codigo")
             Me.ReportPropertyChanged("Codigo")
         End Set
     End Property
     Private _Codigo As String
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ServidorSMTP() As String
         Get
@@ -326,13 +326,13 @@ Public Class cuentascorreo
         End Get
         Set
             Me.ReportPropertyChanging("ServidorSMTP")
-            Me._ServidorSMTP = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "ServidorSMTP")
+            Me._ServidorSMTP = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "ServidorSMTP")
             Me.ReportPropertyChanged("ServidorSMTP")
         End Set
     End Property
     Private _ServidorSMTP As String
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Remitente() As String
         Get
@@ -340,13 +340,13 @@ Public Class cuentascorreo
         End Get
         Set
             Me.ReportPropertyChanging("Remitente")
-            Me._Remitente = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Remitente")
+            Me._Remitente = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Remitente")
             Me.ReportPropertyChanged("Remitente")
         End Set
     End Property
     Private _Remitente As String
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property CuentaCorreo() As String
         Get
@@ -354,13 +354,13 @@ Public Class cuentascorreo
         End Get
         Set
             Me.ReportPropertyChanging("CuentaCorreo")
-            Me._CuentaCorreo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CuentaCorreo")
+            Me._CuentaCorreo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CuentaCorreo")
             Me.ReportPropertyChanged("CuentaCorreo")
         End Set
     End Property
     Private _CuentaCorreo As String
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Password() As String
         Get
@@ -368,13 +368,13 @@ Public Class cuentascorreo
         End Get
         Set
             Me.ReportPropertyChanging("Password")
-            Me._Password = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Password")
+            Me._Password = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Password")
             Me.ReportPropertyChanged("Password")
         End Set
     End Property
     Private _Password As String
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Puerto() As Global.System.Nullable(Of Integer)
         Get
@@ -382,13 +382,13 @@ Public Class cuentascorreo
         End Get
         Set
             Me.ReportPropertyChanging("Puerto")
-            Me._Puerto = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Puerto")
+            Me._Puerto = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Puerto")
             Me.ReportPropertyChanged("Puerto")
         End Set
     End Property
     Private _Puerto As Global.System.Nullable(Of Integer)
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property SSL() As Boolean
         Get
@@ -396,7 +396,7 @@ Public Class cuentascorreo
         End Get
         Set
             Me.ReportPropertyChanging("SSL")
-            Me._SSL = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "SSL")
+            Me._SSL = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "SSL")
             Me.ReportPropertyChanged("SSL")
         End Set
     End Property
@@ -405,14 +405,14 @@ Public Class cuentascorreo
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_correos_cuentas", "correos")>  _
-    Public Property correos() As Global.System.Data.Objects.DataClasses.EntityCollection(Of correos)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_correos_cuentas", "correos")>  _
+    Public Property correos() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of correos)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of correos)("gestioncacoaModel.FK_correos_cuentas", "correos")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of correos)("gestioncacoaModel.FK_correos_cuentas", "correos")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of correos)("gestioncacoaModel.FK_correos_cuentas", "correos", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of correos)("gestioncacoaModel.FK_correos_cuentas", "correos", value)
             End If
         End Set
     End Property
@@ -420,14 +420,14 @@ Public Class cuentascorreo
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_firmantesregistro_cuentascorreo", "firmantesregistro")>  _
-    Public Property firmantesregistro() As Global.System.Data.Objects.DataClasses.EntityCollection(Of firmantesregistro)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_firmantesregistro_cuentascorreo", "firmantesregistro")>  _
+    Public Property firmantesregistro() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of firmantesregistro)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of firmantesregistro)("gestioncacoaModel.FK_firmantesregistro_cuentascorreo", "firmantesregistro")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of firmantesregistro)("gestioncacoaModel.FK_firmantesregistro_cuentascorreo", "firmantesregistro")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of firmantesregistro)("gestioncacoaModel.FK_firmantesregistro_cuentascorreo", "firmantesregistro", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of firmantesregistro)("gestioncacoaModel.FK_firmantesregistro_cuentascorreo", "firmantesregistro", value)
             End If
         End Set
     End Property
@@ -435,14 +435,14 @@ Public Class cuentascorreo
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "organos_cuentascorreo", "organos")>  _
-    Public Property organos() As Global.System.Data.Objects.DataClasses.EntityCollection(Of organos)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "organos_cuentascorreo", "organos")>  _
+    Public Property organos() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of organos)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of organos)("gestioncacoaModel.organos_cuentascorreo", "organos")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of organos)("gestioncacoaModel.organos_cuentascorreo", "organos")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of organos)("gestioncacoaModel.organos_cuentascorreo", "organos", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of organos)("gestioncacoaModel.organos_cuentascorreo", "organos", value)
             End If
         End Set
     End Property
@@ -450,10 +450,10 @@ Public Class cuentascorreo
 End Class
 
 <Global.System.Serializable(),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestioncacoaModel", Name:="destinatariosregent"),  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestioncacoaModel", Name:="destinatariosregent"),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class destinatariosregent
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     '''<summary>
     '''Crear un nuevo objeto destinatariosregent.
@@ -471,7 +471,7 @@ Public Class destinatariosregent
         Return destinatariosregent
     End Function
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idDestinatario() As Integer
         Get
@@ -480,14 +480,14 @@ Public Class destinatariosregent
         Set
             If (Me._idDestinatario <> value) Then
                 Me.ReportPropertyChanging("idDestinatario")
-                Me._idDestinatario = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idDestinatario")
+                Me._idDestinatario = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idDestinatario")
                 Me.ReportPropertyChanged("idDestinatario")
             End If
         End Set
     End Property
     Private _idDestinatario As Integer
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idPersona() As Integer
         Get
@@ -495,13 +495,13 @@ Public Class destinatariosregent
         End Get
         Set
             Me.ReportPropertyChanging("idPersona")
-            Me._idPersona = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idPersona")
+            Me._idPersona = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idPersona")
             Me.ReportPropertyChanged("idPersona")
         End Set
     End Property
     Private _idPersona As Integer
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property CorreoElectronico() As String
         Get
@@ -509,13 +509,13 @@ Public Class destinatariosregent
         End Get
         Set
             Me.ReportPropertyChanging("CorreoElectronico")
-            Me._CorreoElectronico = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false, "CorreoElectronico")
+            Me._CorreoElectronico = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, false, "CorreoElectronico")
             Me.ReportPropertyChanged("CorreoElectronico")
         End Set
     End Property
     Private _CorreoElectronico As String
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idRegistroEntrada() As Integer
         Get
@@ -523,13 +523,13 @@ Public Class destinatariosregent
         End Get
         Set
             Me.ReportPropertyChanging("idRegistroEntrada")
-            Me._idRegistroEntrada = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idRegistroEntrada")
+            Me._idRegistroEntrada = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idRegistroEntrada")
             Me.ReportPropertyChanged("idRegistroEntrada")
         End Set
     End Property
     Private _idRegistroEntrada As Integer
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idCorreo() As Global.System.Nullable(Of Integer)
         Get
@@ -537,13 +537,13 @@ Public Class destinatariosregent
         End Get
         Set
             Me.ReportPropertyChanging("idCorreo")
-            Me._idCorreo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCorreo")
+            Me._idCorreo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCorreo")
             Me.ReportPropertyChanged("idCorreo")
         End Set
     End Property
     Private _idCorreo As Global.System.Nullable(Of Integer)
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FechaVisto() As Global.System.Nullable(Of Date)
         Get
@@ -551,7 +551,7 @@ Public Class destinatariosregent
         End Get
         Set
             Me.ReportPropertyChanging("FechaVisto")
-            Me._FechaVisto = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaVisto")
+            Me._FechaVisto = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaVisto")
             Me.ReportPropertyChanged("FechaVisto")
         End Set
     End Property
@@ -560,25 +560,25 @@ Public Class destinatariosregent
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_Destinatariosregent_correos", "correos")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_Destinatariosregent_correos", "correos")>  _
     Public Property correos() As correos
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestioncacoaModel.FK_Destinatariosregent_correos", "correos").Value
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestioncacoaModel.FK_Destinatariosregent_correos", "correos").Value
         End Get
         Set
-            CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestioncacoaModel.FK_Destinatariosregent_correos", "correos").Value = value
+            CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestioncacoaModel.FK_Destinatariosregent_correos", "correos").Value = value
         End Set
     End Property
     
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property correosReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of correos)
+    Public Property correosReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of correos)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestioncacoaModel.FK_Destinatariosregent_correos", "correos")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestioncacoaModel.FK_Destinatariosregent_correos", "correos")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of correos)("gestioncacoaModel.FK_Destinatariosregent_correos", "correos", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of correos)("gestioncacoaModel.FK_Destinatariosregent_correos", "correos", value)
             End If
         End Set
     End Property
@@ -586,25 +586,25 @@ Public Class destinatariosregent
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_destinatariosregent_personas", "personas")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_destinatariosregent_personas", "personas")>  _
     Public Property personas() As personas
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of personas)("gestioncacoaModel.FK_destinatariosregent_personas", "personas").Value
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of personas)("gestioncacoaModel.FK_destinatariosregent_personas", "personas").Value
         End Get
         Set
-            CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of personas)("gestioncacoaModel.FK_destinatariosregent_personas", "personas").Value = value
+            CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of personas)("gestioncacoaModel.FK_destinatariosregent_personas", "personas").Value = value
         End Set
     End Property
     
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property personasReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of personas)
+    Public Property personasReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of personas)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of personas)("gestioncacoaModel.FK_destinatariosregent_personas", "personas")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of personas)("gestioncacoaModel.FK_destinatariosregent_personas", "personas")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of personas)("gestioncacoaModel.FK_destinatariosregent_personas", "personas", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of personas)("gestioncacoaModel.FK_destinatariosregent_personas", "personas", value)
             End If
         End Set
     End Property
@@ -612,25 +612,25 @@ Public Class destinatariosregent
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_destinatariosregent_registroentrada", "registroentrada")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_destinatariosregent_registroentrada", "registroentrada")>  _
     Public Property registroentrada() As registroentrada
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registroentrada)("gestioncacoaModel.FK_destinatariosregent_registroentrada", "registroentrada").Value
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registroentrada)("gestioncacoaModel.FK_destinatariosregent_registroentrada", "registroentrada").Value
         End Get
         Set
-            CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registroentrada)("gestioncacoaModel.FK_destinatariosregent_registroentrada", "registroentrada").Value = value
+            CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registroentrada)("gestioncacoaModel.FK_destinatariosregent_registroentrada", "registroentrada").Value = value
         End Set
     End Property
     
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property registroentradaReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of registroentrada)
+    Public Property registroentradaReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of registroentrada)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registroentrada)("gestioncacoaModel.FK_destinatariosregent_registroentrada", "registroentrada")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registroentrada)("gestioncacoaModel.FK_destinatariosregent_registroentrada", "registroentrada")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of registroentrada)("gestioncacoaModel.FK_destinatariosregent_registroentrada", "registroentrada", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of registroentrada)("gestioncacoaModel.FK_destinatariosregent_registroentrada", "registroentrada", value)
             End If
         End Set
     End Property

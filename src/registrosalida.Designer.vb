@@ -3,11 +3,11 @@ Option Explicit On
 
 Imports tsl5.Extensiones
 
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestioncacoaModel", Name:="registrosalida"),  _
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestioncacoaModel", Name:="registrosalida"),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=True),  _
  Global.System.Serializable()>  _
 Public Class registrosalida
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
 
     Public ReadOnly Property Organo() As String
         Get
@@ -203,7 +203,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idRegistroSalida() As Integer
         Get
@@ -212,7 +212,7 @@ Public Class registrosalida
         Set
             If (Me._idRegistroSalida <> value) Then
                 Me.ReportPropertyChanging("idRegistroSalida")
-                Me._idRegistroSalida = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idRegistroSalida")
+                Me._idRegistroSalida = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idRegistroSalida")
                 Me.ReportPropertyChanged("idRegistroSalida")
             End If
         End Set
@@ -222,7 +222,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property NumeroRegistro() As String
         Get
@@ -230,7 +230,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("NumeroRegistro")
-            Me._NumeroRegistro = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "NumeroRegistro")
+            Me._NumeroRegistro = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "NumeroRegistro")
             Me.ReportPropertyChanged("NumeroRegistro")
         End Set
     End Property
@@ -239,7 +239,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FechaRegistro() As Global.System.Nullable(Of Date)
         Get
@@ -247,7 +247,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("FechaRegistro")
-            Me._FechaRegistro = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaRegistro")
+            Me._FechaRegistro = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaRegistro")
             Me.ReportPropertyChanged("FechaRegistro")
         End Set
     End Property
@@ -256,7 +256,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FechaDocumento() As Date
         Get
@@ -264,7 +264,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("FechaDocumento")
-            Me._FechaDocumento = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaDocumento")
+            Me._FechaDocumento = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaDocumento")
             Me.ReportPropertyChanged("FechaDocumento")
         End Set
     End Property
@@ -273,7 +273,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Ubicacion() As String
         Get
@@ -281,7 +281,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("Ubicacion")
-            Me._Ubicacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Ubicacion")
+            Me._Ubicacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Ubicacion")
             Me.ReportPropertyChanged("Ubicacion")
         End Set
     End Property
@@ -290,7 +290,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Contenido() As String
         Get
@@ -298,7 +298,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("Contenido")
-            Me._Contenido = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Contenido")
+            Me._Contenido = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Contenido")
             Me.ReportPropertyChanged("Contenido")
         End Set
     End Property
@@ -307,7 +307,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property SHA256FicheroPendienteFirma() As String
         Get
@@ -315,7 +315,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("SHA256FicheroPendienteFirma")
-            Me._SHA256FicheroPendienteFirma = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "SHA256FicheroPendienteFirma")
+            Me._SHA256FicheroPendienteFirma = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "SHA256FicheroPendienteFirma")
             Me.ReportPropertyChanged("SHA256FicheroPendienteFirma")
         End Set
     End Property
@@ -324,7 +324,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property SHA256RegistroAnterior() As String
         Get
@@ -332,7 +332,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("SHA256RegistroAnterior")
-            Me._SHA256RegistroAnterior = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "SHA256RegistroAnterior")
+            Me._SHA256RegistroAnterior = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "SHA256RegistroAnterior")
             Me.ReportPropertyChanged("SHA256RegistroAnterior")
         End Set
     End Property
@@ -341,7 +341,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idRegistroAnterior() As Global.System.Nullable(Of Integer)
         Get
@@ -349,7 +349,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("idRegistroAnterior")
-            Me._idRegistroAnterior = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idRegistroAnterior")
+            Me._idRegistroAnterior = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idRegistroAnterior")
             Me.ReportPropertyChanged("idRegistroAnterior")
         End Set
     End Property
@@ -358,7 +358,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idUsuarioRegistro() As Global.System.Nullable(Of Integer)
         Get
@@ -366,7 +366,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("idUsuarioRegistro")
-            Me._idUsuarioRegistro = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idUsuarioRegistro")
+            Me._idUsuarioRegistro = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idUsuarioRegistro")
             Me.ReportPropertyChanged("idUsuarioRegistro")
         End Set
     End Property
@@ -375,7 +375,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idUsuarioModificador() As Global.System.Nullable(Of Integer)
         Get
@@ -383,7 +383,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("idUsuarioModificador")
-            Me._idUsuarioModificador = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idUsuarioModificador")
+            Me._idUsuarioModificador = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idUsuarioModificador")
             Me.ReportPropertyChanged("idUsuarioModificador")
         End Set
     End Property
@@ -392,7 +392,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ipUsuarioRegistro() As String
         Get
@@ -400,7 +400,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("ipUsuarioRegistro")
-            Me._ipUsuarioRegistro = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "ipUsuarioRegistro")
+            Me._ipUsuarioRegistro = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "ipUsuarioRegistro")
             Me.ReportPropertyChanged("ipUsuarioRegistro")
         End Set
     End Property
@@ -409,7 +409,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ipUsuarioModificador() As String
         Get
@@ -417,7 +417,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("ipUsuarioModificador")
-            Me._ipUsuarioModificador = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "ipUsuarioModificador")
+            Me._ipUsuarioModificador = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "ipUsuarioModificador")
             Me.ReportPropertyChanged("ipUsuarioModificador")
         End Set
     End Property
@@ -426,7 +426,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FechaUltimaModificacion() As Global.System.Nullable(Of Date)
         Get
@@ -434,7 +434,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("FechaUltimaModificacion")
-            Me._FechaUltimaModificacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaUltimaModificacion")
+            Me._FechaUltimaModificacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaUltimaModificacion")
             Me.ReportPropertyChanged("FechaUltimaModificacion")
         End Set
     End Property
@@ -443,7 +443,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FechaAnulacion() As Global.System.Nullable(Of Date)
         Get
@@ -451,7 +451,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("FechaAnulacion")
-            Me._FechaAnulacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaAnulacion")
+            Me._FechaAnulacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaAnulacion")
             Me.ReportPropertyChanged("FechaAnulacion")
         End Set
     End Property
@@ -460,7 +460,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idRegistroCorregido() As Global.System.Nullable(Of Integer)
         Get
@@ -468,7 +468,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("idRegistroCorregido")
-            Me._idRegistroCorregido = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idRegistroCorregido")
+            Me._idRegistroCorregido = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idRegistroCorregido")
             Me.ReportPropertyChanged("idRegistroCorregido")
         End Set
     End Property
@@ -477,7 +477,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idRegistroAlQueAnula() As Global.System.Nullable(Of Integer)
         Get
@@ -485,7 +485,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("idRegistroAlQueAnula")
-            Me._idRegistroAlQueAnula = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idRegistroAlQueAnula")
+            Me._idRegistroAlQueAnula = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idRegistroAlQueAnula")
             Me.ReportPropertyChanged("idRegistroAlQueAnula")
         End Set
     End Property
@@ -494,7 +494,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ErrorEnRegistro() As String
         Get
@@ -502,7 +502,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("ErrorEnRegistro")
-            Me._ErrorEnRegistro = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "ErrorEnRegistro")
+            Me._ErrorEnRegistro = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "ErrorEnRegistro")
             Me.ReportPropertyChanged("ErrorEnRegistro")
         End Set
     End Property
@@ -511,7 +511,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FechaError() As Global.System.Nullable(Of Date)
         Get
@@ -519,7 +519,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("FechaError")
-            Me._FechaError = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaError")
+            Me._FechaError = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaError")
             Me.ReportPropertyChanged("FechaError")
         End Set
     End Property
@@ -528,7 +528,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idCorreo() As Global.System.Nullable(Of Integer)
         Get
@@ -536,7 +536,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("idCorreo")
-            Me._idCorreo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCorreo")
+            Me._idCorreo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCorreo")
             Me.ReportPropertyChanged("idCorreo")
         End Set
     End Property
@@ -545,7 +545,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FechaPreparacion() As Global.System.Nullable(Of Date)
         Get
@@ -553,7 +553,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("FechaPreparacion")
-            Me._FechaPreparacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaPreparacion")
+            Me._FechaPreparacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaPreparacion")
             Me.ReportPropertyChanged("FechaPreparacion")
         End Set
     End Property
@@ -562,7 +562,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FechaValidacion() As Global.System.Nullable(Of Date)
         Get
@@ -570,7 +570,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("FechaValidacion")
-            Me._FechaValidacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaValidacion")
+            Me._FechaValidacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaValidacion")
             Me.ReportPropertyChanged("FechaValidacion")
         End Set
     End Property
@@ -579,7 +579,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FechaCreacion() As Date
         Get
@@ -587,7 +587,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("FechaCreacion")
-            Me._FechaCreacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaCreacion")
+            Me._FechaCreacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaCreacion")
             Me.ReportPropertyChanged("FechaCreacion")
         End Set
     End Property
@@ -596,7 +596,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idTipoRegistroSalida() As Global.System.Nullable(Of Integer)
         Get
@@ -604,7 +604,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("idTipoRegistroSalida")
-            Me._idTipoRegistroSalida = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idTipoRegistroSalida")
+            Me._idTipoRegistroSalida = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idTipoRegistroSalida")
             Me.ReportPropertyChanged("idTipoRegistroSalida")
         End Set
     End Property
@@ -613,7 +613,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idOrgano() As Integer
         Get
@@ -621,7 +621,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("idOrgano")
-            Me._idOrgano = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idOrgano")
+            Me._idOrgano = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idOrgano")
             Me.ReportPropertyChanged("idOrgano")
         End Set
     End Property
@@ -630,7 +630,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property DepartamentoOPersona() As String
         Get
@@ -638,7 +638,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("DepartamentoOPersona")
-            Me._DepartamentoOPersona = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "DepartamentoOPersona")
+            Me._DepartamentoOPersona = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "DepartamentoOPersona")
             Me.ReportPropertyChanged("DepartamentoOPersona")
         End Set
     End Property
@@ -647,7 +647,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property NombreFichero() As String
         Get
@@ -655,7 +655,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("NombreFichero")
-            Me._NombreFichero = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "NombreFichero")
+            Me._NombreFichero = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "NombreFichero")
             Me.ReportPropertyChanged("NombreFichero")
         End Set
     End Property
@@ -664,7 +664,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property PosicionSello() As Global.System.Nullable(Of Integer)
         Get
@@ -672,7 +672,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("PosicionSello")
-            Me._PosicionSello = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "PosicionSello")
+            Me._PosicionSello = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "PosicionSello")
             Me.ReportPropertyChanged("PosicionSello")
         End Set
     End Property
@@ -681,7 +681,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IncluirCodigoVerificacion() As Global.System.Nullable(Of Boolean)
         Get
@@ -689,7 +689,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("IncluirCodigoVerificacion")
-            Me._IncluirCodigoVerificacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "IncluirCodigoVerificacion")
+            Me._IncluirCodigoVerificacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "IncluirCodigoVerificacion")
             Me.ReportPropertyChanged("IncluirCodigoVerificacion")
         End Set
     End Property
@@ -698,7 +698,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FechaProcesoPalabras() As Global.System.Nullable(Of Date)
         Get
@@ -706,7 +706,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("FechaProcesoPalabras")
-            Me._FechaProcesoPalabras = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaProcesoPalabras")
+            Me._FechaProcesoPalabras = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaProcesoPalabras")
             Me.ReportPropertyChanged("FechaProcesoPalabras")
         End Set
     End Property
@@ -715,7 +715,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property RequiereAcuseReciboConCert() As Boolean
         Get
@@ -723,7 +723,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("RequiereAcuseReciboConCert")
-            Me._RequiereAcuseReciboConCert = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "RequiereAcuseReciboConCert")
+            Me._RequiereAcuseReciboConCert = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "RequiereAcuseReciboConCert")
             Me.ReportPropertyChanged("RequiereAcuseReciboConCert")
         End Set
     End Property
@@ -732,7 +732,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idFicheroAcuseRecibo() As Global.System.Nullable(Of Integer)
         Get
@@ -740,7 +740,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("idFicheroAcuseRecibo")
-            Me._idFicheroAcuseRecibo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idFicheroAcuseRecibo")
+            Me._idFicheroAcuseRecibo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idFicheroAcuseRecibo")
             Me.ReportPropertyChanged("idFicheroAcuseRecibo")
         End Set
     End Property
@@ -749,7 +749,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idAccesoWeb() As Global.System.Nullable(Of Integer)
         Get
@@ -757,7 +757,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("idAccesoWeb")
-            Me._idAccesoWeb = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idAccesoWeb")
+            Me._idAccesoWeb = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idAccesoWeb")
             Me.ReportPropertyChanged("idAccesoWeb")
         End Set
     End Property
@@ -766,7 +766,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FechaDescarga() As Global.System.Nullable(Of Date)
         Get
@@ -774,7 +774,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("FechaDescarga")
-            Me._FechaDescarga = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaDescarga")
+            Me._FechaDescarga = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaDescarga")
             Me.ReportPropertyChanged("FechaDescarga")
         End Set
     End Property
@@ -783,7 +783,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idCorreoAvisoNoDescarga() As Global.System.Nullable(Of Integer)
         Get
@@ -791,7 +791,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("idCorreoAvisoNoDescarga")
-            Me._idCorreoAvisoNoDescarga = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCorreoAvisoNoDescarga")
+            Me._idCorreoAvisoNoDescarga = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCorreoAvisoNoDescarga")
             Me.ReportPropertyChanged("idCorreoAvisoNoDescarga")
         End Set
     End Property
@@ -800,7 +800,7 @@ Public Class registrosalida
     ''' <summary>
      ''' No Metadata Documentation available.
      ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idJustificanteNoDescarga() As Global.System.Nullable(Of Integer)
         Get
@@ -808,7 +808,7 @@ Public Class registrosalida
         End Get
         Set
             Me.ReportPropertyChanging("idJustificanteNoDescarga")
-            Me._idJustificanteNoDescarga = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idJustificanteNoDescarga")
+            Me._idJustificanteNoDescarga = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idJustificanteNoDescarga")
             Me.ReportPropertyChanged("idJustificanteNoDescarga")
         End Set
     End Property
@@ -820,13 +820,13 @@ Public Class registrosalida
     <Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrossalida_accesosweg", "accesosweb")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrossalida_accesosweg", "accesosweb")>  _
     Public Property accesosweb() As accesosweb
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of accesosweb)("gestioncacoaModel.FK_registrossalida_accesosweg", "accesosweb").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of accesosweb)("gestioncacoaModel.FK_registrossalida_accesosweg", "accesosweb").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of accesosweb)("gestioncacoaModel.FK_registrossalida_accesosweg", "accesosweb").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of accesosweb)("gestioncacoaModel.FK_registrossalida_accesosweg", "accesosweb").Value = value
         End Set
     End Property
 
@@ -835,13 +835,13 @@ Public Class registrosalida
      ''' </summary>
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property accesoswebReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of accesosweb)
+    Public Property accesoswebReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of accesosweb)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of accesosweb)("gestioncacoaModel.FK_registrossalida_accesosweg", "accesosweb")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of accesosweb)("gestioncacoaModel.FK_registrossalida_accesosweg", "accesosweb")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of accesosweb)("gestioncacoaModel.FK_registrossalida_accesosweg", "accesosweb", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of accesosweb)("gestioncacoaModel.FK_registrossalida_accesosweg", "accesosweb", value)
             End If
         End Set
     End Property
@@ -852,13 +852,13 @@ Public Class registrosalida
     <Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_02_correos", "correos")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_02_correos", "correos")>  _
     Public Property correos() As correos
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestioncacoaModel.FK_registrosalida_02_correos", "correos").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestioncacoaModel.FK_registrosalida_02_correos", "correos").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestioncacoaModel.FK_registrosalida_02_correos", "correos").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestioncacoaModel.FK_registrosalida_02_correos", "correos").Value = value
         End Set
     End Property
 
@@ -867,13 +867,13 @@ Public Class registrosalida
      ''' </summary>
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property correosReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of correos)
+    Public Property correosReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of correos)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestioncacoaModel.FK_registrosalida_02_correos", "correos")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestioncacoaModel.FK_registrosalida_02_correos", "correos")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of correos)("gestioncacoaModel.FK_registrosalida_02_correos", "correos", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of correos)("gestioncacoaModel.FK_registrosalida_02_correos", "correos", value)
             End If
         End Set
     End Property
@@ -884,13 +884,13 @@ Public Class registrosalida
     <Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrossalida_02_correos", "correos")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrossalida_02_correos", "correos")>  _
     Public Property correos1() As correos
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestioncacoaModel.FK_registrossalida_02_correos", "correos").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestioncacoaModel.FK_registrossalida_02_correos", "correos").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestioncacoaModel.FK_registrossalida_02_correos", "correos").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestioncacoaModel.FK_registrossalida_02_correos", "correos").Value = value
         End Set
     End Property
 
@@ -899,13 +899,13 @@ Public Class registrosalida
      ''' </summary>
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property correos1Reference() As Global.System.Data.Objects.DataClasses.EntityReference(Of correos)
+    Public Property correos1Reference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of correos)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestioncacoaModel.FK_registrossalida_02_correos", "correos")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestioncacoaModel.FK_registrossalida_02_correos", "correos")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of correos)("gestioncacoaModel.FK_registrossalida_02_correos", "correos", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of correos)("gestioncacoaModel.FK_registrossalida_02_correos", "correos", value)
             End If
         End Set
     End Property
@@ -916,14 +916,14 @@ Public Class registrosalida
     <Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "destinatariosregistrosalida_registrosalida", "destinatariosregistrosalida")>  _
-    Public Property destinatariosregistrosalida() As Global.System.Data.Objects.DataClasses.EntityCollection(Of destinatariosregistrosalida)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "destinatariosregistrosalida_registrosalida", "destinatariosregistrosalida")>  _
+    Public Property destinatariosregistrosalida() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of destinatariosregistrosalida)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of destinatariosregistrosalida)("gestioncacoaModel.destinatariosregistrosalida_registrosalida", "destinatariosregistrosalida")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of destinatariosregistrosalida)("gestioncacoaModel.destinatariosregistrosalida_registrosalida", "destinatariosregistrosalida")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of destinatariosregistrosalida)("gestioncacoaModel.destinatariosregistrosalida_registrosalida", "destinatariosregistrosalida", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of destinatariosregistrosalida)("gestioncacoaModel.destinatariosregistrosalida_registrosalida", "destinatariosregistrosalida", value)
             End If
         End Set
     End Property
@@ -934,13 +934,13 @@ Public Class registrosalida
     <Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_ficheros_01", "ficheros")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_ficheros_01", "ficheros")>  _
     Public Property ficheros() As ficheros
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestioncacoaModel.FK_registrosalida_ficheros_01", "ficheros").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestioncacoaModel.FK_registrosalida_ficheros_01", "ficheros").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestioncacoaModel.FK_registrosalida_ficheros_01", "ficheros").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestioncacoaModel.FK_registrosalida_ficheros_01", "ficheros").Value = value
         End Set
     End Property
 
@@ -949,13 +949,13 @@ Public Class registrosalida
      ''' </summary>
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property ficherosReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of ficheros)
+    Public Property ficherosReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ficheros)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestioncacoaModel.FK_registrosalida_ficheros_01", "ficheros")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestioncacoaModel.FK_registrosalida_ficheros_01", "ficheros")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ficheros)("gestioncacoaModel.FK_registrosalida_ficheros_01", "ficheros", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ficheros)("gestioncacoaModel.FK_registrosalida_ficheros_01", "ficheros", value)
             End If
         End Set
     End Property
@@ -966,13 +966,13 @@ Public Class registrosalida
     <Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_ficheros_02", "ficheros")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_ficheros_02", "ficheros")>  _
     Public Property ficheros1() As ficheros
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestioncacoaModel.FK_registrosalida_ficheros_02", "ficheros").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestioncacoaModel.FK_registrosalida_ficheros_02", "ficheros").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestioncacoaModel.FK_registrosalida_ficheros_02", "ficheros").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestioncacoaModel.FK_registrosalida_ficheros_02", "ficheros").Value = value
         End Set
     End Property
 
@@ -981,13 +981,13 @@ Public Class registrosalida
      ''' </summary>
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property ficheros1Reference() As Global.System.Data.Objects.DataClasses.EntityReference(Of ficheros)
+    Public Property ficheros1Reference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ficheros)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestioncacoaModel.FK_registrosalida_ficheros_02", "ficheros")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestioncacoaModel.FK_registrosalida_ficheros_02", "ficheros")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ficheros)("gestioncacoaModel.FK_registrosalida_ficheros_02", "ficheros", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of ficheros)("gestioncacoaModel.FK_registrosalida_ficheros_02", "ficheros", value)
             End If
         End Set
     End Property
@@ -998,13 +998,13 @@ Public Class registrosalida
     <Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_organos", "organos")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_organos", "organos")>  _
     Public Property organos() As organos
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of organos)("gestioncacoaModel.FK_registrosalida_organos", "organos").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of organos)("gestioncacoaModel.FK_registrosalida_organos", "organos").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of organos)("gestioncacoaModel.FK_registrosalida_organos", "organos").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of organos)("gestioncacoaModel.FK_registrosalida_organos", "organos").Value = value
         End Set
     End Property
 
@@ -1013,13 +1013,13 @@ Public Class registrosalida
      ''' </summary>
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property organosReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of organos)
+    Public Property organosReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of organos)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of organos)("gestioncacoaModel.FK_registrosalida_organos", "organos")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of organos)("gestioncacoaModel.FK_registrosalida_organos", "organos")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of organos)("gestioncacoaModel.FK_registrosalida_organos", "organos", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of organos)("gestioncacoaModel.FK_registrosalida_organos", "organos", value)
             End If
         End Set
     End Property
@@ -1030,14 +1030,14 @@ Public Class registrosalida
     <Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_registroanterior", "registrosalida1")>  _
-    Public Property registrosalida1() As Global.System.Data.Objects.DataClasses.EntityCollection(Of registrosalida)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_registroanterior", "registrosalida1")>  _
+    Public Property registrosalida1() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of registrosalida)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanterior", "registrosalida1")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanterior", "registrosalida1")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanterior", "registrosalida1", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanterior", "registrosalida1", value)
             End If
         End Set
     End Property
@@ -1048,13 +1048,13 @@ Public Class registrosalida
     <Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_registroanterior", "registrosalida")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_registroanterior", "registrosalida")>  _
     Public Property registrosalida2() As registrosalida
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanterior", "registrosalida").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanterior", "registrosalida").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanterior", "registrosalida").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanterior", "registrosalida").Value = value
         End Set
     End Property
 
@@ -1063,13 +1063,13 @@ Public Class registrosalida
      ''' </summary>
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property registrosalida2Reference() As Global.System.Data.Objects.DataClasses.EntityReference(Of registrosalida)
+    Public Property registrosalida2Reference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of registrosalida)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanterior", "registrosalida")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanterior", "registrosalida")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanterior", "registrosalida", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanterior", "registrosalida", value)
             End If
         End Set
     End Property
@@ -1080,14 +1080,14 @@ Public Class registrosalida
     <Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_registroanulado", "registrosalida1")>  _
-    Public Property registrosalida11() As Global.System.Data.Objects.DataClasses.EntityCollection(Of registrosalida)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_registroanulado", "registrosalida1")>  _
+    Public Property registrosalida11() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of registrosalida)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanulado", "registrosalida1")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanulado", "registrosalida1")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanulado", "registrosalida1", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanulado", "registrosalida1", value)
             End If
         End Set
     End Property
@@ -1098,13 +1098,13 @@ Public Class registrosalida
     <Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_registroanulado", "registrosalida")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_registroanulado", "registrosalida")>  _
     Public Property registrosalida3() As registrosalida
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanulado", "registrosalida").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanulado", "registrosalida").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanulado", "registrosalida").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanulado", "registrosalida").Value = value
         End Set
     End Property
 
@@ -1113,13 +1113,13 @@ Public Class registrosalida
      ''' </summary>
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property registrosalida3Reference() As Global.System.Data.Objects.DataClasses.EntityReference(Of registrosalida)
+    Public Property registrosalida3Reference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of registrosalida)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanulado", "registrosalida")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanulado", "registrosalida")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanulado", "registrosalida", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroanulado", "registrosalida", value)
             End If
         End Set
     End Property
@@ -1130,14 +1130,14 @@ Public Class registrosalida
     <Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_registroCorregido", "registrosalida1")>  _
-    Public Property registrosalida12() As Global.System.Data.Objects.DataClasses.EntityCollection(Of registrosalida)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_registroCorregido", "registrosalida1")>  _
+    Public Property registrosalida12() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of registrosalida)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroCorregido", "registrosalida1")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroCorregido", "registrosalida1")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroCorregido", "registrosalida1", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroCorregido", "registrosalida1", value)
             End If
         End Set
     End Property
@@ -1148,13 +1148,13 @@ Public Class registrosalida
     <Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_registroCorregido", "registrosalida")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_registroCorregido", "registrosalida")>  _
     Public Property registrosalida4() As registrosalida
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroCorregido", "registrosalida").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroCorregido", "registrosalida").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroCorregido", "registrosalida").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroCorregido", "registrosalida").Value = value
         End Set
     End Property
 
@@ -1163,13 +1163,13 @@ Public Class registrosalida
      ''' </summary>
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property registrosalida4Reference() As Global.System.Data.Objects.DataClasses.EntityReference(Of registrosalida)
+    Public Property registrosalida4Reference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of registrosalida)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroCorregido", "registrosalida")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroCorregido", "registrosalida")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroCorregido", "registrosalida", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of registrosalida)("gestioncacoaModel.FK_registrosalida_registroCorregido", "registrosalida", value)
             End If
         End Set
     End Property
@@ -1180,13 +1180,13 @@ Public Class registrosalida
     <Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_tiposregistrosalida", "tiposregistrosalida")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_tiposregistrosalida", "tiposregistrosalida")>  _
     Public Property tiposregistrosalida() As tiposregistrosalida
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of tiposregistrosalida)("gestioncacoaModel.FK_registrosalida_tiposregistrosalida", "tiposregistrosalida").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of tiposregistrosalida)("gestioncacoaModel.FK_registrosalida_tiposregistrosalida", "tiposregistrosalida").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of tiposregistrosalida)("gestioncacoaModel.FK_registrosalida_tiposregistrosalida", "tiposregistrosalida").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of tiposregistrosalida)("gestioncacoaModel.FK_registrosalida_tiposregistrosalida", "tiposregistrosalida").Value = value
         End Set
     End Property
 
@@ -1195,13 +1195,13 @@ Public Class registrosalida
      ''' </summary>
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property tiposregistrosalidaReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of tiposregistrosalida)
+    Public Property tiposregistrosalidaReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of tiposregistrosalida)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of tiposregistrosalida)("gestioncacoaModel.FK_registrosalida_tiposregistrosalida", "tiposregistrosalida")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of tiposregistrosalida)("gestioncacoaModel.FK_registrosalida_tiposregistrosalida", "tiposregistrosalida")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of tiposregistrosalida)("gestioncacoaModel.FK_registrosalida_tiposregistrosalida", "tiposregistrosalida", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of tiposregistrosalida)("gestioncacoaModel.FK_registrosalida_tiposregistrosalida", "tiposregistrosalida", value)
             End If
         End Set
     End Property
@@ -1212,13 +1212,13 @@ Public Class registrosalida
     <Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_usuarios", "usuarios")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_usuarios", "usuarios")>  _
     Public Property usuarios() As usuarios
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestioncacoaModel.FK_registrosalida_usuarios", "usuarios").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestioncacoaModel.FK_registrosalida_usuarios", "usuarios").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestioncacoaModel.FK_registrosalida_usuarios", "usuarios").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestioncacoaModel.FK_registrosalida_usuarios", "usuarios").Value = value
         End Set
     End Property
 
@@ -1227,13 +1227,13 @@ Public Class registrosalida
      ''' </summary>
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property usuariosReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of usuarios)
+    Public Property usuariosReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of usuarios)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestioncacoaModel.FK_registrosalida_usuarios", "usuarios")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestioncacoaModel.FK_registrosalida_usuarios", "usuarios")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of usuarios)("gestioncacoaModel.FK_registrosalida_usuarios", "usuarios", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of usuarios)("gestioncacoaModel.FK_registrosalida_usuarios", "usuarios", value)
             End If
         End Set
     End Property
@@ -1244,13 +1244,13 @@ Public Class registrosalida
     <Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_usuarios1", "usuarios")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_usuarios1", "usuarios")>  _
     Public Property usuarios1() As usuarios
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestioncacoaModel.FK_registrosalida_usuarios1", "usuarios").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestioncacoaModel.FK_registrosalida_usuarios1", "usuarios").Value
         End Get
         Set
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestioncacoaModel.FK_registrosalida_usuarios1", "usuarios").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestioncacoaModel.FK_registrosalida_usuarios1", "usuarios").Value = value
         End Set
     End Property
 
@@ -1259,13 +1259,13 @@ Public Class registrosalida
      ''' </summary>
     <Global.System.ComponentModel.Browsable(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property usuarios1Reference() As Global.System.Data.Objects.DataClasses.EntityReference(Of usuarios)
+    Public Property usuarios1Reference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of usuarios)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestioncacoaModel.FK_registrosalida_usuarios1", "usuarios")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestioncacoaModel.FK_registrosalida_usuarios1", "usuarios")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of usuarios)("gestioncacoaModel.FK_registrosalida_usuarios1", "usuarios", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of usuarios)("gestioncacoaModel.FK_registrosalida_usuarios1", "usuarios", value)
             End If
         End Set
     End Property
@@ -1276,14 +1276,14 @@ Public Class registrosalida
     <Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_validadoresregistrosalida_registrosalida", "validadoresregistrosalida")>  _
-    Public Property validadoresregistrosalida() As Global.System.Data.Objects.DataClasses.EntityCollection(Of validadoresregistrosalida)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_validadoresregistrosalida_registrosalida", "validadoresregistrosalida")>  _
+    Public Property validadoresregistrosalida() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of validadoresregistrosalida)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of validadoresregistrosalida)("gestioncacoaModel.FK_validadoresregistrosalida_registrosalida", "validadoresregistrosalida")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of validadoresregistrosalida)("gestioncacoaModel.FK_validadoresregistrosalida_registrosalida", "validadoresregistrosalida")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of validadoresregistrosalida)("gestioncacoaModel.FK_validadoresregistrosalida_registrosalida", "validadoresregistrosalida", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of validadoresregistrosalida)("gestioncacoaModel.FK_validadoresregistrosalida_registrosalida", "validadoresregistrosalida", value)
             End If
         End Set
     End Property

@@ -1,8 +1,8 @@
 Option Strict Off
 Imports System
 Imports System.ComponentModel
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.CompilerServices
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
@@ -238,18 +238,18 @@ Partial Public Class tiposregistroentrada
      SoapIgnoreAttribute(), _
      DataMemberAttribute(), _
      EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_Destinatariostiporegent_tiposregistroentrada", "destinatariostiporegent")> _
-    Public Property destinatariostiporegent() As Global.System.Data.Objects.DataClasses.EntityCollection(Of destinatariostiporegent)
+    Public Property destinatariostiporegent() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of destinatariostiporegent)
         Get
             ' The same collection instance comes back on every read, never Nothing. It holds only
             ' entities that have been added or loaded, so call Load to fill it from the database.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of destinatariostiporegent)("gestioncacoaModel.FK_Destinatariostiporegent_tiposregistroentrada", "destinatariostiporegent")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of destinatariostiporegent)("gestioncacoaModel.FK_Destinatariostiporegent_tiposregistroentrada", "destinatariostiporegent")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityCollection(Of destinatariostiporegent))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of destinatariostiporegent))
             ' This setter lets data contract deserialization hand back a collection. Nothing is
             ' ignored, so a missing member in the serialized data leaves the current collection in
             ' place.
             If value IsNot Nothing Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of destinatariostiporegent)("gestioncacoaModel.FK_Destinatariostiporegent_tiposregistroentrada", "destinatariostiporegent", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of destinatariostiporegent)("gestioncacoaModel.FK_Destinatariostiporegent_tiposregistroentrada", "destinatariostiporegent", value)
             End If
         End Set
     End Property
@@ -265,12 +265,12 @@ Partial Public Class tiposregistroentrada
         Get
             ' This returns Nothing when no organos is related or when the related entity has not
             ' been loaded.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of organos)("gestioncacoaModel.FK_tiposregistroentrada_organos", "organos").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of organos)("gestioncacoaModel.FK_tiposregistroentrada_organos", "organos").Value
         End Get
         Set(value As organos)
             ' Assigning Nothing removes the relationship, and assigning another entity replaces
             ' it. Either change is recorded only when SaveChanges runs.
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of organos)("gestioncacoaModel.FK_tiposregistroentrada_organos", "organos").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of organos)("gestioncacoaModel.FK_tiposregistroentrada_organos", "organos").Value = value
         End Set
     End Property
     ''' <summary>
@@ -279,13 +279,13 @@ Partial Public Class tiposregistroentrada
     ''' </summary>
     <BrowsableAttribute(False), _
      DataMemberAttribute()> _
-    Public Property organosReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of organos)
+    Public Property organosReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of organos)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of organos)("gestioncacoaModel.FK_tiposregistroentrada_organos", "organos")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of organos)("gestioncacoaModel.FK_tiposregistroentrada_organos", "organos")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityReference(Of organos))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of organos))
             If value IsNot Nothing Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of organos)("gestioncacoaModel.FK_tiposregistroentrada_organos", "organos", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of organos)("gestioncacoaModel.FK_tiposregistroentrada_organos", "organos", value)
             End If
         End Set
     End Property
@@ -297,15 +297,15 @@ Partial Public Class tiposregistroentrada
      SoapIgnoreAttribute(), _
      DataMemberAttribute(), _
      EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registroentrada_tiposregistroentrada", "registroentrada")> _
-    Public Property registroentrada() As Global.System.Data.Objects.DataClasses.EntityCollection(Of registroentrada)
+    Public Property registroentrada() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of registroentrada)
         Get
             ' The relationship and role strings must match the model exactly. A mismatch only
             ' surfaces at run time, when the property is first used.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of registroentrada)("gestioncacoaModel.FK_registroentrada_tiposregistroentrada", "registroentrada")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of registroentrada)("gestioncacoaModel.FK_registroentrada_tiposregistroentrada", "registroentrada")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityCollection(Of registroentrada))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of registroentrada))
             If value IsNot Nothing Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of registroentrada)("gestioncacoaModel.FK_registroentrada_tiposregistroentrada", "registroentrada", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of registroentrada)("gestioncacoaModel.FK_registroentrada_tiposregistroentrada", "registroentrada", value)
             End If
         End Set
     End Property
@@ -317,15 +317,15 @@ Partial Public Class tiposregistroentrada
      SoapIgnoreAttribute(), _
      DataMemberAttribute(), _
      EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "remitentestiposregistroentrada_tiposregistroentrada", "remitentestiposregistroentrada")> _
-    Public Property remitentestiposregistroentrada() As Global.System.Data.Objects.DataClasses.EntityCollection(Of remitentestiposregistroentrada)
+    Public Property remitentestiposregistroentrada() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of remitentestiposregistroentrada)
         Get
             ' This relationship name has no FK_ prefix, unlike the others. Copy it exactly as it
             ' stands.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of remitentestiposregistroentrada)("gestioncacoaModel.remitentestiposregistroentrada_tiposregistroentrada", "remitentestiposregistroentrada")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of remitentestiposregistroentrada)("gestioncacoaModel.remitentestiposregistroentrada_tiposregistroentrada", "remitentestiposregistroentrada")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityCollection(Of remitentestiposregistroentrada))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of remitentestiposregistroentrada))
             If value IsNot Nothing Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of remitentestiposregistroentrada)("gestioncacoaModel.remitentestiposregistroentrada_tiposregistroentrada", "remitentestiposregistroentrada", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of remitentestiposregistroentrada)("gestioncacoaModel.remitentestiposregistroentrada_tiposregistroentrada", "remitentestiposregistroentrada", value)
             End If
         End Set
     End Property

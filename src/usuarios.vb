@@ -1,8 +1,8 @@
 Option Strict Off
 Imports System
 Imports System.ComponentModel
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.CompilerServices
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
@@ -217,12 +217,12 @@ Partial Public Class usuarios
         Get
             ' This returns Nothing when no enumeraciones is related or when it has not been loaded
             ' yet.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestioncacoaModel.FK_usuarios_enumeraciones", "enumeraciones").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestioncacoaModel.FK_usuarios_enumeraciones", "enumeraciones").Value
         End Get
         Set(value As enumeraciones)
             ' Assigning Nothing drops the relationship, and the database is changed only at
             ' SaveChanges.
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestioncacoaModel.FK_usuarios_enumeraciones", "enumeraciones").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestioncacoaModel.FK_usuarios_enumeraciones", "enumeraciones").Value = value
         End Set
     End Property
     ''' <summary>
@@ -231,13 +231,13 @@ Partial Public Class usuarios
     ''' </summary>
     <BrowsableAttribute(False), _
      DataMemberAttribute()> _
-    Public Property enumeracionesReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of enumeraciones)
+    Public Property enumeracionesReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of enumeraciones)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestioncacoaModel.FK_usuarios_enumeraciones", "enumeraciones")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestioncacoaModel.FK_usuarios_enumeraciones", "enumeraciones")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityReference(Of enumeraciones))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of enumeraciones))
             If value IsNot Nothing Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of enumeraciones)("gestioncacoaModel.FK_usuarios_enumeraciones", "enumeraciones", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of enumeraciones)("gestioncacoaModel.FK_usuarios_enumeraciones", "enumeraciones", value)
             End If
         End Set
     End Property
@@ -252,23 +252,23 @@ Partial Public Class usuarios
     Public Property gruposusuarios() As gruposusuarios
         Get
             ' This returns Nothing when no group is related or when it has not been loaded.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of gruposusuarios)("gestioncacoaModel.FK_usuarios_gruposusuarios", "gruposusuarios").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of gruposusuarios)("gestioncacoaModel.FK_usuarios_gruposusuarios", "gruposusuarios").Value
         End Get
         Set(value As gruposusuarios)
             ' Assigning Nothing removes the user from its group relationship once changes are
             ' saved.
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of gruposusuarios)("gestioncacoaModel.FK_usuarios_gruposusuarios", "gruposusuarios").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of gruposusuarios)("gestioncacoaModel.FK_usuarios_gruposusuarios", "gruposusuarios").Value = value
         End Set
     End Property
     <BrowsableAttribute(False), _
      DataMemberAttribute()> _
-    Public Property gruposusuariosReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of gruposusuarios)
+    Public Property gruposusuariosReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of gruposusuarios)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of gruposusuarios)("gestioncacoaModel.FK_usuarios_gruposusuarios", "gruposusuarios")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of gruposusuarios)("gestioncacoaModel.FK_usuarios_gruposusuarios", "gruposusuarios")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityReference(Of gruposusuarios))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of gruposusuarios))
             If value IsNot Nothing Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of gruposusuarios)("gestioncacoaModel.FK_usuarios_gruposusuarios", "gruposusuarios", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of gruposusuarios)("gestioncacoaModel.FK_usuarios_gruposusuarios", "gruposusuarios", value)
             End If
         End Set
     End Property
@@ -280,15 +280,15 @@ Partial Public Class usuarios
      SoapIgnoreAttribute(), _
      DataMemberAttribute(), _
      EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_personas_usuarios", "personas")> _
-    Public Property personas() As Global.System.Data.Objects.DataClasses.EntityCollection(Of personas)
+    Public Property personas() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of personas)
         Get
             ' This collection is never Nothing. It holds only added or loaded personas until Load
             ' is called.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of personas)("gestioncacoaModel.FK_personas_usuarios", "personas")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of personas)("gestioncacoaModel.FK_personas_usuarios", "personas")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityCollection(Of personas))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of personas))
             If value IsNot Nothing Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of personas)("gestioncacoaModel.FK_personas_usuarios", "personas", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of personas)("gestioncacoaModel.FK_personas_usuarios", "personas", value)
             End If
         End Set
     End Property
@@ -300,16 +300,16 @@ Partial Public Class usuarios
      SoapIgnoreAttribute(), _
      DataMemberAttribute(), _
      EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registroentrada_usuarioregistro", "registroentrada")> _
-    Public Property registroentrada() As Global.System.Data.Objects.DataClasses.EntityCollection(Of registroentrada)
+    Public Property registroentrada() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of registroentrada)
         Get
             ' usuarios has two separate relationships to registroentrada, so the same entry can
             ' appear in this collection and in registroentrada1. The relationship name in the
             ' attribute, not the numeric suffix, tells them apart.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of registroentrada)("gestioncacoaModel.FK_registroentrada_usuarioregistro", "registroentrada")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of registroentrada)("gestioncacoaModel.FK_registroentrada_usuarioregistro", "registroentrada")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityCollection(Of registroentrada))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of registroentrada))
             If value IsNot Nothing Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of registroentrada)("gestioncacoaModel.FK_registroentrada_usuarioregistro", "registroentrada", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of registroentrada)("gestioncacoaModel.FK_registroentrada_usuarioregistro", "registroentrada", value)
             End If
         End Set
     End Property
@@ -321,15 +321,15 @@ Partial Public Class usuarios
      SoapIgnoreAttribute(), _
      DataMemberAttribute(), _
      EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registroentrada_usuarios", "registroentrada")> _
-    Public Property registroentrada1() As Global.System.Data.Objects.DataClasses.EntityCollection(Of registroentrada)
+    Public Property registroentrada1() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of registroentrada)
         Get
             ' This is the second registroentrada relationship, FK_registroentrada_usuarios. Adding
             ' an entry here does not add it to registroentrada.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of registroentrada)("gestioncacoaModel.FK_registroentrada_usuarios", "registroentrada")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of registroentrada)("gestioncacoaModel.FK_registroentrada_usuarios", "registroentrada")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityCollection(Of registroentrada))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of registroentrada))
             If value IsNot Nothing Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of registroentrada)("gestioncacoaModel.FK_registroentrada_usuarios", "registroentrada", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of registroentrada)("gestioncacoaModel.FK_registroentrada_usuarios", "registroentrada", value)
             End If
         End Set
     End Property
@@ -341,15 +341,15 @@ Partial Public Class usuarios
      SoapIgnoreAttribute(), _
      DataMemberAttribute(), _
      EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_usuarios", "registrosalida")> _
-    Public Property registrosalida() As Global.System.Data.Objects.DataClasses.EntityCollection(Of registrosalida)
+    Public Property registrosalida() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of registrosalida)
         Get
             ' As with registroentrada, there are two relationships to registrosalida, and only the
             ' relationship names distinguish them.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_usuarios", "registrosalida")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_usuarios", "registrosalida")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityCollection(Of registrosalida))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of registrosalida))
             If value IsNot Nothing Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_usuarios", "registrosalida", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_usuarios", "registrosalida", value)
             End If
         End Set
     End Property
@@ -361,17 +361,17 @@ Partial Public Class usuarios
      SoapIgnoreAttribute(), _
      DataMemberAttribute(), _
      EdmRelationshipNavigationPropertyAttribute("gestioncacoaModel", "FK_registrosalida_usuarios1", "registrosalida")> _
-    Public Property registrosalida1() As Global.System.Data.Objects.DataClasses.EntityCollection(Of registrosalida)
+    Public Property registrosalida1() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of registrosalida)
         Get
             ' The relationship string ends in 1 while the role name does not, and both must match
             ' the model exactly.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_usuarios1", "registrosalida")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_usuarios1", "registrosalida")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityCollection(Of registrosalida))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of registrosalida))
             If value IsNot Nothing Then
                 ' Nothing is ignored, so a missing member in deserialized data leaves the existing
                 ' collection untouched.
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_usuarios1", "registrosalida", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_usuarios1", "registrosalida", value)
             End If
         End Set
     End Property

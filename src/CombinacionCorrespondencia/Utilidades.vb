@@ -488,7 +488,7 @@ Public Class Utilidades
 
         ' OverwriteChanges makes the template be reread from the database rather than taken from
         ' an entity this context already tracks.
-        bd.plantillas.MergeOption = System.Data.Objects.MergeOption.OverwriteChanges
+        bd.plantillas.MergeOption = System.Data.Entity.Core.Objects.MergeOption.OverwriteChanges
         ' Throws if no template has this code.
         Dim oPlantilla As plantillas = bd.plantillas.First(Function(x) x.Codigo = Plantilla)
         ImprimePlantillaFusionada(oPlantilla.ficheros.Fichero, Datos, ImpresoraPredeterminada)
