@@ -1,0 +1,34 @@
+''' <summary>Rows that several tests need, written through the library's own context.</summary>
+Friend Module Datos
+    ''' <summary>A text no other test uses.</summary>
+    Function Unico(ByVal prefijo As String) As String
+        Return prefijo & Guid.NewGuid().ToString("N").Substring(0, 10)
+    End Function
+
+    ''' <summary>
+    ''' A new organo with the mail account and signatory (and the signatory's person) that its
+    ''' non-null keys name. Person and organo point at each other, so this one step runs with
+    ''' foreign key checks off on the context's session.
+    ''' </summary>
+    Function NuevoOrgano(ByVal bd As gestioncacoaEntities) As organos
+        bd.Connection.Open()
+        bd.ExecuteStoreCommand("SET FOREIGN_KEY_CHECKS = 0")
+        Dim organo As New organos With {.Nombre = Unico("Órgano "), .Codigo = Unico("O"), .cuentascorreo = New cuentascorreo()}
+        bd.AddToorganos(organo)
+        bd.SaveChanges()
+        Dim persona As New personas With {.DocumentoIdentidad = Unico("P"), .organos = organo}
+        Dim firmante As New firmantesregistro With {.Cargo = "Secretario", .LocalizacionFirma = "Sevilla", .ContactoFirma = "-", .personas = persona}
+        bd.AddTofirmantesregistro(firmante)
+        bd.SaveChanges()
+        organo.idFirmanteRegistroEntrada = firmante.idFirmante
+        bd.SaveChanges()
+        bd.ExecuteStoreCommand("SET FOREIGN_KEY_CHECKS = 1")
+        Return organo
+    End Function
+
+    Function NuevaEntidad(ByVal bd As gestioncacoaEntities, ByVal razonSocial As String) As entidades
+        Dim entidad As New entidades With {.RazonSocial = razonSocial, .CIF = Unico("B"), .Telefono1 = "954 123 456", .Email = "estudio@example.org"}
+        bd.AddToentidades(entidad)
+        Return entidad
+    End Function
+End Module
