@@ -32,3 +32,19 @@ Friend Module Datos
         Return entidad
     End Function
 End Module
+
+Friend Module DatosRuta
+    ''' <summary>
+    ''' The data folder that CONF.RUTADATOS names, with the trailing separator the library's paths
+    ''' expect; the row is added when the database has none.
+    ''' </summary>
+    Function RutaDatos(ByVal bd As gestioncacoaEntities) As String
+        Dim fila = bd.enumeraciones.FirstOrDefault(Function(x) x.Codigo = "CONF.RUTADATOS")
+        If fila Is Nothing Then
+            fila = New enumeraciones With {.Codigo = "CONF.RUTADATOS", .Descripcion = "Carpeta de datos", .ValorAlfabeticoLargo = IO.Path.Combine(IO.Path.GetTempPath(), "bdbelteria-datos") & "/"}
+            bd.AddToenumeraciones(fila)
+            bd.SaveChanges()
+        End If
+        Return fila.ValorAlfabeticoLargo
+    End Function
+End Module
