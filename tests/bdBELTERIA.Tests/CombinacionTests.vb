@@ -10,12 +10,6 @@ Public Class CombinacionTests
     ''' <summary>A self-signed certificate for "CN=Estudio Uno, SERIALNUMBER=B11111111" (DER).</summary>
     Private Const Certificado As String = "MIICMjCCAZugAwIBAgIUYADfP2jVjUudv4IIYXgyYCEmrKgwDQYJKoZIhvcNAQELBQAwKjEUMBIGA1UEAwwLRXN0dWRpbyBVbm8xEjAQBgNVBAUTCUIxMTExMTExMTAgFw0yNjEyMTUwNTQ4MzFaGA8yMTI2MTEyMTA1NDgzMVowKjEUMBIGA1UEAwwLRXN0dWRpbyBVbm8xEjAQBgNVBAUTCUIxMTExMTExMTCBnzANBgkqhkiG9w0BAQEFAAOBjQAwgYkCgYEAxD0MsKhONOX6rRKoGchHEi1xAJLJPGGnC0cqqkELZC0AHsmO7VKcnI8P6//7Ap3OgMa/nyN+eWACrX0z0uTQ/f3gT3BgmEXKzJ49+f/Ox7IfjxguAofAydppmt2efF+xy26EaE4UFECU8cZrOu5JMxanoOHNERsrdJj32TH4aOECAwEAAaNTMFEwHQYDVR0OBBYEFGvM2wJIy/EX3RXhONTgQ3QxvLIWMB8GA1UdIwQYMBaAFGvM2wJIy/EX3RXhONTgQ3QxvLIWMA8GA1UdEwEB/wQFMAMBAf8wDQYJKoZIhvcNAQELBQADgYEASycnpXHuC6KOeBKEUQG7MHHqpQ/xKHGvawm9J4HINRxLwg1e8DzGZSkrYNrLPUIOWEWKrHlBIpleWQLKm1JX/+vdDoorO9iYYMsWSeUrlTpgcYMBg2ysnagwzIVGEITli6od7zSOHXbXF7VxAaIoZjLWQiscf/ZQm4nK/p41eJs="
 
-    Private Shared Function TextoPdf(ByVal pdf As Byte()) As String
-        Dim texto = Text.Encoding.GetEncoding("iso-8859-1").GetString(pdf)
-        Assert.StartsWith("%PDF-", texto)
-        Return String.Join(vbLf, Regex.Matches(texto, "\((.*)\) Tj").Cast(Of Match)().Select(Function(m) Regex.Replace(m.Groups(1).Value, "\\(.)", "$1")))
-    End Function
-
     <Fact>
     Public Sub AcuseReciboLeeRemitenteYHuellaDelPdf()
         Dim id As Integer

@@ -1,3 +1,5 @@
+Imports System.Text.RegularExpressions
+
 ''' <summary>Rows that several tests need, written through the library's own context.</summary>
 Friend Module Datos
     ''' <summary>A text no other test uses.</summary>
@@ -24,6 +26,13 @@ Friend Module Datos
         bd.SaveChanges()
         bd.ExecuteStoreCommand("SET FOREIGN_KEY_CHECKS = 1")
         Return organo
+    End Function
+
+    ' <summary>The text lines of a PDF that the PDF stand-in wrote.</summary>
+    Function TextoPdf(ByVal pdf As Byte()) As String
+        Dim texto = Text.Encoding.GetEncoding("iso-8859-1").GetString(pdf)
+        Xunit.Assert.StartsWith("%PDF-", texto)
+        Return String.Join(vbLf, Regex.Matches(texto, "\((.*)\) Tj").Cast(Of Match)().Select(Function(m) Regex.Replace(m.Groups(1).Value, "\\(.)", "$1")))
     End Function
 
     Function NuevaEntidad(ByVal bd As gestioncacoaEntities, ByVal razonSocial As String) As entidades
