@@ -47,7 +47,44 @@ Namespace DevExpress.XtraRichEdit
                     primero = False
                     For Each elemento In plantilla
                         Dim copia = elemento.CloneNode(True)
-                        RellenaCampos(copia, registro)
+                        ' Simple fields: <w:fldSimple w:instr="MERGEFIELD Nombre">.
+                        For Each campo In copia.Descendants(Of W.SimpleField)().ToList()
+                            Dim valor = ValorCampo(campo.Instruction.Value, registro)
+                            If valor Is Nothing Then Continue For
+                            Dim formato = campo.Descendants(Of W.RunProperties)().FirstOrDefault()
+                            campo.InsertBeforeSelf(NuevaEjecucion(formato, valor))
+                            campo.Remove()
+                        Next
+                        ' Complex fields: runs from fldChar begin through instrText and separate to end.
+                        Dim parrafos = copia.Descendants(Of W.Paragraph)().ToList()
+                        If TypeOf copia Is W.Paragraph Then parrafos.Add(CType(copia, W.Paragraph))
+                        For Each parrafo In parrafos
+                            Dim ejecuciones = parrafo.Descendants(Of W.Run)().ToList()
+                            Dim i As Integer = 0
+                            While i < ejecuciones.Count
+                                Dim marca = ejecuciones(i).GetFirstChild(Of W.FieldChar)()
+                                If marca Is Nothing OrElse marca.FieldCharType.Value <> W.FieldCharValues.Begin Then
+                                    i += 1
+                                    Continue While
+                                End If
+                                Dim fin As Integer = i + 1
+                                Dim instruccion As String = ""
+                                While fin < ejecuciones.Count
+                                    Dim m2 = ejecuciones(fin).GetFirstChild(Of W.FieldChar)()
+                                    If m2 IsNot Nothing AndAlso m2.FieldCharType.Value = W.FieldCharValues.End Then Exit While
+                                    instruccion &= String.Concat(ejecuciones(fin).Elements(Of W.FieldCode)().Select(Function(x) x.Text))
+                                    fin += 1
+                                End While
+                                Dim valor = ValorCampo(instruccion, registro)
+                                If valor IsNot Nothing AndAlso fin < ejecuciones.Count Then
+                                    ejecuciones(i).InsertBeforeSelf(NuevaEjecucion(ejecuciones(i).RunProperties, valor))
+                                    For j As Integer = i To fin
+                                        ejecuciones(j).Remove()
+                                    Next
+                                End If
+                                i = fin + 1
+                            End While
+                        Next
                         cuerpo.AppendChild(copia)
                     Next
                 Next
@@ -72,65 +109,19 @@ Namespace DevExpress.XtraRichEdit
             Return ejecucion
         End Function
 
-        Private Shared Sub RellenaCampos(ByVal elemento As Global.DocumentFormat.OpenXml.OpenXmlElement, ByVal registro As Object)
-            ' Simple fields: <w:fldSimple w:instr="MERGEFIELD Nombre">.
-            For Each campo In elemento.Descendants(Of W.SimpleField)().ToList()
-                Dim valor = ValorCampo(campo.Instruction.Value, registro)
-                If valor Is Nothing Then Continue For
-                Dim formato = campo.Descendants(Of W.RunProperties)().FirstOrDefault()
-                campo.InsertBeforeSelf(NuevaEjecucion(formato, valor))
-                campo.Remove()
-            Next
-            ' Complex fields: runs from fldChar begin through instrText and separate to end.
-            Dim parrafos = elemento.Descendants(Of W.Paragraph)().ToList()
-            If TypeOf elemento Is W.Paragraph Then parrafos.Add(CType(elemento, W.Paragraph))
-            For Each parrafo In parrafos
-                Dim ejecuciones = parrafo.Descendants(Of W.Run)().ToList()
-                Dim i As Integer = 0
-                While i < ejecuciones.Count
-                    Dim marca = ejecuciones(i).GetFirstChild(Of W.FieldChar)()
-                    If marca Is Nothing OrElse marca.FieldCharType.Value <> W.FieldCharValues.Begin Then
-                        i += 1
-                        Continue While
-                    End If
-                    Dim fin As Integer = i + 1
-                    Dim instruccion As String = ""
-                    While fin < ejecuciones.Count
-                        Dim m2 = ejecuciones(fin).GetFirstChild(Of W.FieldChar)()
-                        If m2 IsNot Nothing AndAlso m2.FieldCharType.Value = W.FieldCharValues.End Then Exit While
-                        instruccion &= String.Concat(ejecuciones(fin).Elements(Of W.FieldCode)().Select(Function(x) x.Text))
-                        fin += 1
-                    End While
-                    Dim valor = ValorCampo(instruccion, registro)
-                    If valor IsNot Nothing AndAlso fin < ejecuciones.Count Then
-                        ejecuciones(i).InsertBeforeSelf(NuevaEjecucion(ejecuciones(i).RunProperties, valor))
-                        For j As Integer = i To fin
-                            ejecuciones(j).Remove()
-                        Next
-                    End If
-                    i = fin + 1
-                End While
-            Next
-        End Sub
-
-        ''' <summary>The text of the document: one line per paragraph, one page per section.</summary>
-        Private Function TextoPorSecciones() As List(Of List(Of String))
-            Dim resultado As New List(Of List(Of String)) From {New List(Of String)}
-            Using doc As WordprocessingDocument = WordprocessingDocument.Open(New MemoryStream(_Documento), False)
-                For Each parrafo In doc.MainDocumentPart.Document.Body.Descendants(Of W.Paragraph)()
-                    resultado.Last().Add(String.Concat(parrafo.Descendants(Of W.Text)().Select(Function(x) x.Text)))
-                    If parrafo.ParagraphProperties IsNot Nothing AndAlso parrafo.ParagraphProperties.SectionProperties IsNot Nothing Then
-                        resultado.Add(New List(Of String))
-                    End If
-                Next
-            End Using
-            Return resultado
-        End Function
-
         Public Sub ExportToPdf(ByVal stream As Stream)
             Dim latin1 As Text.Encoding = Text.Encoding.GetEncoding("iso-8859-1")
             Dim objetos As New List(Of String)
-            Dim paginas = TextoPorSecciones()
+            ' The text of the document: one line per paragraph, one page per section.
+            Dim paginas As New List(Of List(Of String)) From {New List(Of String)}
+            Using doc As WordprocessingDocument = WordprocessingDocument.Open(New MemoryStream(_Documento), False)
+                For Each parrafo In doc.MainDocumentPart.Document.Body.Descendants(Of W.Paragraph)()
+                    paginas.Last().Add(String.Concat(parrafo.Descendants(Of W.Text)().Select(Function(x) x.Text)))
+                    If parrafo.ParagraphProperties IsNot Nothing AndAlso parrafo.ParagraphProperties.SectionProperties IsNot Nothing Then
+                        paginas.Add(New List(Of String))
+                    End If
+                Next
+            End Using
             Dim kids As New List(Of String)
             objetos.Add("<< /Type /Catalog /Pages 2 0 R >>")
             objetos.Add(Nothing)

@@ -42,7 +42,8 @@ Public Class CombinacionTests
             r.remitentesregistroentrada.Add(New remitentesregistroentrada With {.entidades = NuevaEntidad(bd, "Sin fichero")})
             bd.AddToregistroentrada(r)
             bd.SaveChanges()
-            RutaDatos(bd)
+            Dim pdf = RutaDatos(bd) & "REGISTRO/ENTRADA/" & r.idRegistroEntrada & ".PDF"
+            If File.Exists(pdf) Then File.Delete(pdf)
             Dim ex = Assert.Throws(Of Exception)(Sub() CombinacionCorrespondencia.Utilidades.ObtieneCCAcuseRecibo(New List(Of registroentrada) From {r}, MostrarProgreso:=True))
             Assert.IsAssignableFrom(Of IOException)(ex.InnerException)
             Assert.False(DevExpress.Xpf.Core.DXSplashScreen.IsActive)
@@ -107,13 +108,21 @@ Public Class CombinacionTests
     End Sub
 
     <Fact>
-    Public Sub RegistrosDeLosEstudiosDeCostes()
+    Public Sub CalculoCostesLlevaLasFasesDelEstudio()
         Dim completo = CombinacionCorrespondencia.Utilidades.ObtieneCCCalculoCostes(New List(Of CostesProduccionClass) From {
             New CostesProduccionClass With {.DescripcionSimulacion = "Vivienda", .CHHTrabajadorProduccion = 30, .CEHBrutoAcumuladoLiquidacion = 900, .CEHCosteNetoEncargo = 1200}}).Single()
         Assert.Equal({"Vivienda", "30", "900", "1200"}, {completo.Descripcion, completo.CosteHPProduccion, completo.rcfBrutoAcLiquidacion, completo.PrecioTotalEncargo})
+    End Sub
+
+    <Fact>
+    Public Sub CalculoCostesSimplificadoLlevaElEncargo()
         Dim simplificado = CombinacionCorrespondencia.Utilidades.ObtieneCCCalculoCostesSimplificado(New List(Of CostesProduccionSimplificados) From {
             New CostesProduccionSimplificados With {.DescripcionSimulacion = "Nave", .CEProyecto = 700, .CETotalEncargo = 1500}}).Single()
         Assert.Equal({"Nave", "700", "1500"}, {simplificado.Descripcion, simplificado.Proyecyo, simplificado.TotalEncargo})
+    End Sub
+
+    <Fact>
+    Public Sub URBANDSimpLlevaHorasYGastos()
         Dim simp = CombinacionCorrespondencia.Utilidades.ObtieneCCURBANDSimp(New List(Of HerramientaUrbandSimplificados) From {
             New HerramientaUrbandSimplificados With {.DescripcionSimulacion = "Plan", .CHHTotalHoras = 80, .CEHGastosGenerales = 13}}).Single()
         Assert.Equal({"Plan", "80", "13"}, {simp.Descripcion, simp.HorasProyecto, simp.GastosGenerales})
