@@ -28,7 +28,7 @@ Friend Module Datos
         Return organo
     End Function
 
-    ' <summary>The text lines of a PDF that the PDF stand-in wrote.</summary>
+    ''' <summary>The text lines of a PDF that the PDF stand-in wrote.</summary>
     Function TextoPdf(ByVal pdf As Byte()) As String
         Dim texto = Text.Encoding.GetEncoding("iso-8859-1").GetString(pdf)
         Xunit.Assert.StartsWith("%PDF-", texto)
@@ -40,9 +40,7 @@ Friend Module Datos
         bd.AddToentidades(entidad)
         Return entidad
     End Function
-End Module
 
-Friend Module DatosRuta
     ''' <summary>
     ''' The data folder that CONF.RUTADATOS names, with the trailing separator the library's paths
     ''' expect; the row is added when the database has none.
