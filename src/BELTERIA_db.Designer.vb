@@ -330,7 +330,7 @@ Public Class entidades
 
     Public ReadOnly Property NombreSinPunto() As String
         Get
-            Return RazonSocial.TrimEnd("."c)
+            Return If(RazonSocial, "").TrimEnd("."c)
         End Get
     End Property
 

@@ -46,11 +46,11 @@ Public Class personas
         End Get
         Set(value As Boolean)
             ' Only a missing link combined with True creates a new, blank usuarios and attaches it
-            ' through the relationship.
+            ' through the relationship; False unlinks the user, True keeps an existing link.
             If usuarios Is Nothing And value = True Then
                 Dim usu As New usuarios
                 usuarios = usu
-            Else
+            ElseIf value = False Then
                 usuarios = Nothing
             End If
         End Set

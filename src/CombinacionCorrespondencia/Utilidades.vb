@@ -18,41 +18,42 @@ Public Class Utilidades
             Dim Contador As Integer = 0
             Dim TotalRegLista As Integer = ListaPolizasG.Count()
 
-            Dim bd As gestioncacoaEntities = bdBELTERIA.Utilidades.NuevaConexion()
+            Using bd As gestioncacoaEntities = bdBELTERIA.Utilidades.NuevaConexion()
 
-            ' First throws if the CONF.RUTADATOS entry is missing, and ToString throws if its
-            ' value is null.
-            Dim RutaDatos As String = bd.enumeraciones.First(Function(x) x.Codigo = "CONF.RUTADATOS").ValorAlfabeticoLargo.ToString()
-            ' Taken once from the database clock, so every record in the batch shares the same
-            ' long Spanish date.
-            Dim FecCa As String = tsl5.Utilidades.FechaEnCastellano(bdBELTERIA.Utilidades.AhoraMysql(bd), tsl5.FormatoFechasEnum.FechasLargas)
+                ' First throws if the CONF.RUTADATOS entry is missing, and ToString throws if its
+                ' value is null.
+                Dim RutaDatos As String = bd.enumeraciones.First(Function(x) x.Codigo = "CONF.RUTADATOS").ValorAlfabeticoLargo.ToString()
+                ' Taken once from the database clock, so every record in the batch shares the same
+                ' long Spanish date.
+                Dim FecCa As String = tsl5.Utilidades.FechaEnCastellano(bdBELTERIA.Utilidades.AhoraMysql(bd), tsl5.FormatoFechasEnum.FechasLargas)
 
-            For Each Reg In ListaPolizasG
-                Contador = Contador + 1
-                ' The counter is 1-based; the third of ten records shows "Preparando informe (3 de
-                ' 10 registros)".
-                If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.SetState("Preparando informe (" & Contador.ToString & " de " & TotalRegLista.ToString & " registros)")
+                For Each Reg In ListaPolizasG
+                    Contador = Contador + 1
+                    ' The counter is 1-based; the third of ten records shows "Preparando informe (3 de
+                    ' 10 registros)".
+                    If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.SetState("Preparando informe (" & Contador.ToString & " de " & TotalRegLista.ToString & " registros)")
 
-                Rec = New CombinacionCorrespondenciaAcuseRecibo()
-                With Rec
-                    .IdAcuseRecibo = Reg.idRegistroEntrada
-                    .Fecha = FecCa
-                    ' First throws if a record has no senders. DNI, name, phone and email all come
-                    ' from that first sender only.
-                    .DNI = Reg.remitentesregistroentrada.First.entidades.CIF
-                    .RazonSocial = Reg.remitentesregistroentrada.First.entidades.RazonSocial
-                    .Asunto = Reg.Contenido
-                    .Telefono = Reg.remitentesregistroentrada.First.Telefono
-                    .Email = Reg.remitentesregistroentrada.First.Email
-                    ' Reads the whole stored PDF to hash it. With RutaDatos "D:\Datos\" and id 125
-                    ' the file is "D:\Datos\REGISTRO\ENTRADA\125.PDF". A missing file throws and
-                    ' aborts the whole list, not just this record.
-                    .Hash = tsl5.crypt.SHA256(System.IO.File.ReadAllBytes(RutaDatos & "REGISTRO\ENTRADA\" & Reg.idRegistroEntrada.ToString & ".PDF"))
-                End With
+                    Rec = New CombinacionCorrespondenciaAcuseRecibo()
+                    With Rec
+                        .IdAcuseRecibo = Reg.idRegistroEntrada
+                        .Fecha = FecCa
+                        ' First throws if a record has no senders. DNI, name, phone and email all come
+                        ' from that first sender only.
+                        .DNI = Reg.remitentesregistroentrada.First.entidades.CIF
+                        .RazonSocial = Reg.remitentesregistroentrada.First.entidades.RazonSocial
+                        .Asunto = Reg.Contenido
+                        .Telefono = Reg.remitentesregistroentrada.First.Telefono
+                        .Email = Reg.remitentesregistroentrada.First.Email
+                        ' Reads the whole stored PDF to hash it. With RutaDatos "D:\Datos\" and id 125
+                        ' the file is "D:\Datos\REGISTRO\ENTRADA\125.PDF". A missing file throws and
+                        ' aborts the whole list, not just this record.
+                        .Hash = tsl5.crypt.SHA256(System.IO.File.ReadAllBytes(RutaDatos & "REGISTRO\ENTRADA\" & Reg.idRegistroEntrada.ToString & ".PDF"))
+                    End With
 
-                ListaCombinacionCorrespondencia.Add(Rec)
+                    ListaCombinacionCorrespondencia.Add(Rec)
 
-            Next
+                Next
+            End Using
 
             Return ListaCombinacionCorrespondencia
         Catch ex As Exception
@@ -85,60 +86,61 @@ Public Class Utilidades
             Dim Contador As Integer = 0
             Dim TotalRegLista As Integer = regs.Count()
 
-            Dim bd As gestioncacoaEntities = bdBELTERIA.Utilidades.NuevaConexion()
+            Using bd As gestioncacoaEntities = bdBELTERIA.Utilidades.NuevaConexion()
 
-            Dim RutaDatos As String = bd.enumeraciones.First(Function(x) x.Codigo = "CONF.RUTADATOS").ValorAlfabeticoLargo.ToString()
-            Dim FecCa As String = tsl5.Utilidades.FechaEnCastellano(bdBELTERIA.Utilidades.AhoraMysql(bd), tsl5.FormatoFechasEnum.FechasLargas)
+                Dim RutaDatos As String = bd.enumeraciones.First(Function(x) x.Codigo = "CONF.RUTADATOS").ValorAlfabeticoLargo.ToString()
+                Dim FecCa As String = tsl5.Utilidades.FechaEnCastellano(bdBELTERIA.Utilidades.AhoraMysql(bd), tsl5.FormatoFechasEnum.FechasLargas)
 
-            For Each Reg In regs
-                ' Needs accesosweb loaded with certificate bytes. Null or unreadable bytes throw
-                ' and stop the whole batch.
-                Dim certificado As New System.Security.Cryptography.X509Certificates.X509Certificate2(Reg.accesosweb.Certificado)
-                Contador = Contador + 1
-                If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.SetState("Preparando informe (" & Contador.ToString & " de " & TotalRegLista.ToString & " registros)")
+                For Each Reg In regs
+                    ' Needs accesosweb loaded with certificate bytes. Null or unreadable bytes throw
+                    ' and stop the whole batch.
+                    Dim certificado As New System.Security.Cryptography.X509Certificates.X509Certificate2(Reg.accesosweb.Certificado)
+                    Contador = Contador + 1
+                    If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.SetState("Preparando informe (" & Contador.ToString & " de " & TotalRegLista.ToString & " registros)")
 
-                ' The recipient is the one whose CIF equals the web access document. If none
-                ' matches, phone and email are left empty.
-                Dim Destinatario As destinatariosregistrosalida = Reg.destinatariosregistrosalida.FirstOrDefault(Function(x) x.entidades.CIF = Reg.accesosweb.DocumentoIdentidad)
+                    ' The recipient is the one whose CIF equals the web access document. If none
+                    ' matches, phone and email are left empty.
+                    Dim Destinatario As destinatariosregistrosalida = Reg.destinatariosregistrosalida.FirstOrDefault(Function(x) x.entidades.CIF = Reg.accesosweb.DocumentoIdentidad)
 
-                Rec = New CombinacionCorrespondenciaAcuseReciboDescarga()
-                With Rec
-                    .NumeroRegistro = Reg.NumeroRegistro
-                    ' FechaDescarga.Value throws when the date is null, so only downloaded records
-                    ' may be passed in.
-                    .Fecha = Reg.FechaDescarga.Value.ToString("dd/MM/yyyy HH:mm")
-                    ' DNI and RazonSocial come from the web access that downloaded the record, not
-                    ' from the recipient entity.
-                    .DNI = Reg.accesosweb.DocumentoIdentidad
-                    .RazonSocial = Reg.accesosweb.RazonSocial
-                    .Asunto = Reg.Contenido
-                    .Telefono = If(Destinatario IsNot Nothing, Destinatario.entidades.Telefono1, "")
-                    .Email = If(Destinatario IsNot Nothing, Destinatario.entidades.Email, "")
+                    Rec = New CombinacionCorrespondenciaAcuseReciboDescarga()
+                    With Rec
+                        .NumeroRegistro = Reg.NumeroRegistro
+                        ' FechaDescarga.Value throws when the date is null, so only downloaded records
+                        ' may be passed in.
+                        .Fecha = Reg.FechaDescarga.Value.ToString("dd/MM/yyyy HH:mm")
+                        ' DNI and RazonSocial come from the web access that downloaded the record, not
+                        ' from the recipient entity.
+                        .DNI = Reg.accesosweb.DocumentoIdentidad
+                        .RazonSocial = Reg.accesosweb.RazonSocial
+                        .Asunto = Reg.Contenido
+                        .Telefono = If(Destinatario IsNot Nothing, Destinatario.entidades.Telefono1, "")
+                        .Email = If(Destinatario IsNot Nothing, Destinatario.entidades.Email, "")
 
-                    ' When this local directory exists, every record gets the fixed text below in
-                    ' Hash instead of a computed value.
-                    If Not System.IO.Directory.Exists("c:\jalberen.tfs") Then
-                        ' The órgano folder is the part after the last "_" in the text before the
-                        ' first "-"; e.g. "RS_COAL-0001" gives "COAL". A number with neither
-                        ' separator is used whole.
-                        Dim Organo As String = Reg.NumeroRegistro.Split("-")(0).Split("_").Last()
-                        ' For that example the path is RutaDatos &
-                        ' "registro\salida\COAL\RS_COAL-0001_R.pdf", so RutaDatos must already end
-                        ' in a backslash.
-                        Dim rutaSalida As String = RutaDatos & "registro\salida\" & Organo & "\" & Reg.NumeroRegistro & "_R.pdf"
-                        .Hash = tsl5.crypt.SHA256(rutaSalida)
-                    Else
-                        .Hash = " ** realizado desde jalberen **"
-                    End If
+                        ' When this local directory exists, every record gets the fixed text below in
+                        ' Hash instead of a computed value.
+                        If Not System.IO.Directory.Exists("c:\jalberen.tfs") Then
+                            ' The órgano folder is the part after the last "_" in the text before the
+                            ' first "-"; e.g. "RS_COAL-0001" gives "COAL". A number with neither
+                            ' separator is used whole.
+                            Dim Organo As String = Reg.NumeroRegistro.Split("-")(0).Split("_").Last()
+                            ' For that example the path is RutaDatos &
+                            ' "registro\salida\COAL\RS_COAL-0001_R.pdf", so RutaDatos must already end
+                            ' in a backslash.
+                            Dim rutaSalida As String = RutaDatos & "registro\salida\" & Organo & "\" & Reg.NumeroRegistro & "_R.pdf"
+                            .Hash = tsl5.crypt.SHA256(System.IO.File.ReadAllBytes(rutaSalida))
+                        Else
+                            .Hash = " ** realizado desde jalberen **"
+                        End If
 
-                    .HuellaDigital = certificado.Thumbprint
-                    .Sujeto = certificado.Subject
-                    .Organo = Reg.Organo
-                End With
+                        .HuellaDigital = certificado.Thumbprint
+                        .Sujeto = certificado.Subject
+                        .Organo = Reg.Organo
+                    End With
 
-                ListaCombinacionCorrespondencia.Add(Rec)
+                    ListaCombinacionCorrespondencia.Add(Rec)
 
-            Next
+                Next
+            End Using
 
             Return ListaCombinacionCorrespondencia
         Catch ex As Exception
@@ -167,43 +169,44 @@ Public Class Utilidades
             Dim Contador As Integer = 0
             Dim TotalRegLista As Integer = regs.Count()
 
-            Dim bd As gestioncacoaEntities = bdBELTERIA.Utilidades.NuevaConexion()
+            Using bd As gestioncacoaEntities = bdBELTERIA.Utilidades.NuevaConexion()
 
 
-            Dim FecCa As String = tsl5.Utilidades.FechaEnCastellano(bdBELTERIA.Utilidades.AhoraMysql(bd), tsl5.FormatoFechasEnum.FechasLargas)
+                Dim FecCa As String = tsl5.Utilidades.FechaEnCastellano(bdBELTERIA.Utilidades.AhoraMysql(bd), tsl5.FormatoFechasEnum.FechasLargas)
 
-            For Each Reg In regs
-                Contador = Contador + 1
-                If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.SetState("Preparando informe (" & Contador.ToString & " de " & TotalRegLista.ToString & " registros)")
+                For Each Reg In regs
+                    Contador = Contador + 1
+                    If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.SetState("Preparando informe (" & Contador.ToString & " de " & TotalRegLista.ToString & " registros)")
 
-                Rec = New CombinacionCorrespondenciaJustificanteNoDescarga()
-                With Rec
-                    .NumeroRegistro = Reg.NumeroRegistro
-                    ' Uses the local machine clock at merge time, not the database clock or the
-                    ' download date.
-                    .Fecha = Now.ToString("dd/MM/yyyy HH:mm")
-                    ' Lists every recipient's CIF, joined with " - ". A record with no recipients
-                    ' gives an empty string.
-                    .DNI = String.Join(" - ", Reg.destinatariosregistrosalida.Select(Function(x) x.entidades.CIF).ToList())
-                    .RazonSocial = Reg.Destinatarios
-                    .Asunto = Reg.Contenido
-                    ' Only numbers that pass the Spanish phone check are kept; others are dropped
-                    ' silently. With three recipients and one invalid phone, DNI lists three
-                    ' values and Telefono two, so positions need not line up.
-                    .Telefono = String.Join(" - ", Reg.destinatariosregistrosalida.ToList().Where(Function(x) x.entidades.Telefono1.EsNumeroTelefonoEspañolValido()).Select(Function(x) x.entidades.Telefono1).ToList())
-                    ' Same filtering as Telefono, using the email check.
-                    .Email = String.Join(" - ", Reg.destinatariosregistrosalida.ToList().Where(Function(x) x.entidades.Email.EsEmailValido()).Select(Function(x) x.entidades.Email).ToList())
-                    .Organo = Reg.Organo
-                    .idEmailNoDescarga = Reg.idCorreoAvisoNoDescarga.ToString()
-                    .idPrimerEmail = Reg.idCorreo.ToString()
-                    ' Requires the correos navigation to be present; a missing send date gives an
-                    ' empty string.
-                    .FechaEnvioPrimerEmail = If(Reg.correos.FechaEnvio IsNot Nothing, Reg.correos.FechaEnvio.Value.ToString("dd/MM/yyyy HH:mm"), "")
-                End With
+                    Rec = New CombinacionCorrespondenciaJustificanteNoDescarga()
+                    With Rec
+                        .NumeroRegistro = Reg.NumeroRegistro
+                        ' Uses the local machine clock at merge time, not the database clock or the
+                        ' download date.
+                        .Fecha = Now.ToString("dd/MM/yyyy HH:mm")
+                        ' Lists every recipient's CIF, joined with " - ". A record with no recipients
+                        ' gives an empty string.
+                        .DNI = String.Join(" - ", Reg.destinatariosregistrosalida.Select(Function(x) x.entidades.CIF).ToList())
+                        .RazonSocial = Reg.Destinatarios
+                        .Asunto = Reg.Contenido
+                        ' Only numbers that pass the Spanish phone check are kept; others are dropped
+                        ' silently. With three recipients and one invalid phone, DNI lists three
+                        ' values and Telefono two, so positions need not line up.
+                        .Telefono = String.Join(" - ", Reg.destinatariosregistrosalida.ToList().Where(Function(x) x.entidades.Telefono1.EsNumeroTelefonoEspañolValido()).Select(Function(x) x.entidades.Telefono1).ToList())
+                        ' Same filtering as Telefono, using the email check.
+                        .Email = String.Join(" - ", Reg.destinatariosregistrosalida.ToList().Where(Function(x) x.entidades.Email.EsEmailValido()).Select(Function(x) x.entidades.Email).ToList())
+                        .Organo = Reg.Organo
+                        .idEmailNoDescarga = Reg.idCorreoAvisoNoDescarga.ToString()
+                        .idPrimerEmail = Reg.idCorreo.ToString()
+                        ' Requires the correos navigation to be present; a missing send date gives an
+                        ' empty string.
+                        .FechaEnvioPrimerEmail = If(Reg.correos.FechaEnvio IsNot Nothing, Reg.correos.FechaEnvio.Value.ToString("dd/MM/yyyy HH:mm"), "")
+                    End With
 
-                ListaCombinacionCorrespondencia.Add(Rec)
+                    ListaCombinacionCorrespondencia.Add(Rec)
 
-            Next
+                Next
+            End Using
 
             Return ListaCombinacionCorrespondencia
         Catch ex As Exception
@@ -456,19 +459,20 @@ Public Class Utilidades
             End If
             If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.SetState("Fusionando datos ...")
 
-            Dim Documento As New DevExpress.XtraRichEdit.RichEditControl
-            ' The bytes must be a .docx document; any other format fails to load here.
-            Documento.LoadDocument(New System.IO.MemoryStream(Plantilla), DevExpress.XtraRichEdit.DocumentFormat.OpenXml)
-            Dim MergeDocumentOptions As DevExpress.XtraRichEdit.API.Native.MailMergeOptions = Documento.CreateMailMergeOptions()
-            MergeDocumentOptions.DataSource = Datos
-            ' NewSection puts each data record in its own section, so a list of N records yields
-            ' one document holding N copies of the template.
-            MergeDocumentOptions.MergeMode = DevExpress.XtraRichEdit.API.Native.MergeMode.NewSection
-            Dim MemoryStream As New System.IO.MemoryStream()
-            Documento.MailMerge(MergeDocumentOptions, MemoryStream, DevExpress.XtraRichEdit.DocumentFormat.OpenXml)
-            ' The stream is left positioned at its end. Callers must Seek(0) before reading it, as
-            ' both callers below do.
-            Return MemoryStream
+            Using Documento As New DevExpress.XtraRichEdit.RichEditControl
+                ' The bytes must be a .docx document; any other format fails to load here.
+                Documento.LoadDocument(New System.IO.MemoryStream(Plantilla), DevExpress.XtraRichEdit.DocumentFormat.OpenXml)
+                Dim MergeDocumentOptions As DevExpress.XtraRichEdit.API.Native.MailMergeOptions = Documento.CreateMailMergeOptions()
+                MergeDocumentOptions.DataSource = Datos
+                ' NewSection puts each data record in its own section, so a list of N records yields
+                ' one document holding N copies of the template.
+                MergeDocumentOptions.MergeMode = DevExpress.XtraRichEdit.API.Native.MergeMode.NewSection
+                Dim MemoryStream As New System.IO.MemoryStream()
+                Documento.MailMerge(MergeDocumentOptions, MemoryStream, DevExpress.XtraRichEdit.DocumentFormat.OpenXml)
+                ' The stream is left positioned at its end. Callers must Seek(0) before reading it, as
+                ' both callers below do.
+                Return MemoryStream
+            End Using
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
@@ -509,16 +513,17 @@ Public Class Utilidades
             DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)((System.Windows.WindowStartupLocation.CenterScreen))
             DevExpress.Xpf.Core.DXSplashScreen.SetState("Imprimiendo ...")
             MemoryStream.Seek(0, System.IO.SeekOrigin.Begin)
-            Dim Documento As New DevExpress.XtraRichEdit.RichEditControl
-            Documento.LoadDocument(MemoryStream, DevExpress.XtraRichEdit.DocumentFormat.OpenXml)
-            ' Closed before Print or the dialog runs. The Finally closes it again only if it is
-            ' still active.
-            DevExpress.Xpf.Core.DXSplashScreen.Close()
-            If ImpresoraPredeterminada Then
-                Documento.Print()
-            Else
-                Documento.ShowPrintDialog()
-            End If
+            Using Documento As New DevExpress.XtraRichEdit.RichEditControl
+                Documento.LoadDocument(MemoryStream, DevExpress.XtraRichEdit.DocumentFormat.OpenXml)
+                ' Closed before Print or the dialog runs. The Finally closes it again only if it is
+                ' still active.
+                DevExpress.Xpf.Core.DXSplashScreen.Close()
+                If ImpresoraPredeterminada Then
+                    Documento.Print()
+                Else
+                    Documento.ShowPrintDialog()
+                End If
+            End Using
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
@@ -542,14 +547,15 @@ Public Class Utilidades
             End If
             If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.SetState("Generando PDF ...")
             MemoryStream.Seek(0, System.IO.SeekOrigin.Begin)
-            Dim Documento As New DevExpress.XtraRichEdit.RichEditControl
-            Documento.LoadDocument(MemoryStream, DevExpress.XtraRichEdit.DocumentFormat.OpenXml)
-            ' Closed here, before the export. The Finally still checks IsActive, because this line
-            ' may already have closed it.
-            If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.Close()
-            Dim MemoryStream2 As New System.IO.MemoryStream()
-            Documento.ExportToPdf(MemoryStream2)
-            Return MemoryStream2.ToArray()
+            Using Documento As New DevExpress.XtraRichEdit.RichEditControl
+                Documento.LoadDocument(MemoryStream, DevExpress.XtraRichEdit.DocumentFormat.OpenXml)
+                ' Closed here, before the export. The Finally still checks IsActive, because this line
+                ' may already have closed it.
+                If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.Close()
+                Dim MemoryStream2 As New System.IO.MemoryStream()
+                Documento.ExportToPdf(MemoryStream2)
+                Return MemoryStream2.ToArray()
+            End Using
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)

@@ -12,6 +12,7 @@ Namespace DevExpress.XtraRichEdit
     End Enum
 
     Public Class RichEditControl
+        Implements IDisposable
         Private _Documento As Byte()
 
         Public Sub LoadDocument(ByVal stream As Stream, ByVal format As DocumentFormat)
@@ -167,6 +168,11 @@ Namespace DevExpress.XtraRichEdit
         ''' <summary>There is no dialog to show: the document goes to the printer stand-in.</summary>
         Public Sub ShowPrintDialog()
             Print()
+        End Sub
+
+        ''' <summary>The control holds no handles here; disposing releases the loaded document.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
+            _Documento = Nothing
         End Sub
     End Class
 End Namespace

@@ -33,11 +33,6 @@ Public Class crypt
             Return BitConverter.ToString(sha.ComputeHash(datos)).Replace("-", "").ToLowerInvariant()
         End Using
     End Function
-
-    ''' <summary>SHA-256 of the text itself (UTF-8).</summary>
-    Public Shared Function SHA256(ByVal texto As String) As String
-        Return SHA256(System.Text.Encoding.UTF8.GetBytes(texto))
-    End Function
 End Class
 
 Public Enum FormatoFechasEnum

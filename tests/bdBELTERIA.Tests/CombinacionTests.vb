@@ -62,13 +62,16 @@ Public Class CombinacionTests
             r.destinatariosregistrosalida.Add(New destinatariosregistrosalida With {.entidades = descargado})
             bd.AddToregistrosalida(r)
             bd.SaveChanges()
+            Dim pdf As Byte() = {37, 80, 68, 70, 49}
+            Directory.CreateDirectory(rutaDatosConfigurada & "registro/salida/COAL")
+            File.WriteAllBytes(rutaDatosConfigurada & "registro/salida/COAL/RS_COAL-0001_R.pdf", pdf)
             Dim acuse = CombinacionCorrespondencia.Utilidades.ObtieneCCAcuseReciboDescarga(New List(Of registrosalida) From {r}).Single()
             Assert.Equal("RS_COAL-0001", acuse.NumeroRegistro)
             Assert.Equal("01/12/2026 09:05", acuse.Fecha)
             Assert.Equal(descargado.CIF, acuse.DNI)
             Assert.Equal("954 123 456", acuse.Telefono)
             Assert.Equal(r.organos.Nombre, acuse.Organo)
-            Assert.Equal(tsl5.crypt.SHA256(rutaDatosConfigurada & "registro\salida\COAL\RS_COAL-0001_R.pdf"), acuse.Hash)
+            Assert.Equal(tsl5.crypt.SHA256(pdf), acuse.Hash)
             Assert.Equal(BitConverter.ToString(Security.Cryptography.SHA1.Create().ComputeHash(Convert.FromBase64String(Certificado))).Replace("-", ""), acuse.HuellaDigital)
             Assert.Contains("CN=Estudio Uno", acuse.Sujeto)
 

@@ -31,6 +31,7 @@ Public Class RegistrosTests
         Dim e As New entidades() With {.RazonSocial = "Estudio Gómez S.L.", .CIF = "B12345678"}
         Assert.Equal("Estudio Gómez S.L. (B12345678)", e.RazonSocialCIF)
         Assert.Equal("Estudio Gómez S.L", e.NombreSinPunto)
+        Assert.Equal("", New entidades().NombreSinPunto)
     End Sub
 End Class
 
@@ -87,6 +88,12 @@ Public Class RelacionesTests
             p = bd.personas.First(Function(x) x.idPersona = sinRegistros)
             Assert.Null(p.RegistroEntrada)
             Assert.Null(p.RegistroSalida)
+            p.AccesoAlPrograma = True
+            Dim usuario = p.usuarios
+            p.AccesoAlPrograma = True
+            Assert.Same(usuario, p.usuarios)
+            p.AccesoAlPrograma = False
+            Assert.Null(p.usuarios)
         End Using
     End Sub
 
