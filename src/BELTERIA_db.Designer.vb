@@ -330,7 +330,7 @@ Public Class entidades
 
     Public ReadOnly Property NombreSinPunto() As String
         Get
-            Return If(RazonSocial, "").TrimEnd("."c)
+            Return tsl5.Extensiones.StringExtensions.NothingAVacio(RazonSocial).TrimEnd("."c)
         End Get
     End Property
 
