@@ -1,5 +1,3 @@
-Imports System.Windows.Controls
-
 Namespace CombinacionCorrespondencia
 
     ''' <summary>
