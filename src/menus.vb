@@ -44,7 +44,7 @@ Public Class menus
 
     <EdmScalarProperty(EntityKeyProperty:=True, IsNullable:=False)>
     <DataMember()>
-    Public Overloads Property idMenus() As Integer
+    Public Property idMenus() As Integer
         Get
             Return _idMenus
         End Get
@@ -61,7 +61,7 @@ Public Class menus
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMember()>
-    Public Overloads Property Texto() As String
+    Public Property Texto() As String
         Get
             Return _Texto
         End Get
@@ -74,7 +74,7 @@ Public Class menus
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMember()>
-    Public Overloads Property Ayuda() As String
+    Public Property Ayuda() As String
         Get
             Return _Ayuda
         End Get
@@ -87,7 +87,7 @@ Public Class menus
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMember()>
-    Public Overloads Property Accion() As String
+    Public Property Accion() As String
         Get
             Return _Accion
         End Get
@@ -103,7 +103,7 @@ Public Class menus
     ''' </summary>
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMember()>
-    Public Overloads Property Orden() As Nullable(Of Integer)
+    Public Property Orden() As Nullable(Of Integer)
         Get
             Return _Orden
         End Get
@@ -120,7 +120,7 @@ Public Class menus
     ''' </summary>
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMember()>
-    Public Overloads Property idMenuPadre() As Nullable(Of Integer)
+    Public Property idMenuPadre() As Nullable(Of Integer)
         Get
             Return _idMenuPadre
         End Get
@@ -133,7 +133,7 @@ Public Class menus
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMember()>
-    Public Overloads Property idGrupoMenu() As Nullable(Of Integer)
+    Public Property idGrupoMenu() As Nullable(Of Integer)
         Get
             Return _idGrupoMenu
         End Get
@@ -150,7 +150,7 @@ Public Class menus
     ''' </summary>
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMember()>
-    Public Overloads Property MostrarEnPanel() As Nullable(Of Boolean)
+    Public Property MostrarEnPanel() As Nullable(Of Boolean)
         Get
             Return _MostrarEnPanel
         End Get
@@ -163,7 +163,7 @@ Public Class menus
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMember()>
-    Public Overloads Property idPermiso() As Nullable(Of Integer)
+    Public Property idPermiso() As Nullable(Of Integer)
         Get
             Return _idPermiso
         End Get
@@ -176,7 +176,7 @@ Public Class menus
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMember()>
-    Public Overloads Property Desplegado() As Boolean
+    Public Property Desplegado() As Boolean
         Get
             Return _Desplegado
         End Get
@@ -199,7 +199,7 @@ Public Class menus
     <SoapIgnore()>
     <DataMember()>
     <EdmRelationshipNavigationProperty("gestioncacoaModel", "FK_menus_gruposmenus", "gruposmenus")>
-    Public Overloads Property gruposmenus() As gruposmenus
+    Public Property gruposmenus() As gruposmenus
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of gruposmenus)("gestioncacoaModel.FK_menus_gruposmenus", "gruposmenus").Value
         End Get
@@ -214,7 +214,7 @@ Public Class menus
     ''' </summary>
     <Browsable(False)>
     <DataMember()>
-    Public Overloads Property gruposmenusReference() As EntityReference(Of gruposmenus)
+    Public Property gruposmenusReference() As EntityReference(Of gruposmenus)
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of gruposmenus)("gestioncacoaModel.FK_menus_gruposmenus", "gruposmenus")
         End Get
@@ -233,7 +233,7 @@ Public Class menus
     <SoapIgnore()>
     <DataMember()>
     <EdmRelationshipNavigationProperty("gestioncacoaModel", "FK_menus_permisos", "permisos")>
-    Public Overloads Property permisos() As permisos
+    Public Property permisos() As permisos
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of permisos)("gestioncacoaModel.FK_menus_permisos", "permisos").Value
         End Get
@@ -248,7 +248,7 @@ Public Class menus
     ''' </summary>
     <Browsable(False)>
     <DataMember()>
-    Public Overloads Property permisosReference() As EntityReference(Of permisos)
+    Public Property permisosReference() As EntityReference(Of permisos)
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of permisos)("gestioncacoaModel.FK_menus_permisos", "permisos")
         End Get

@@ -36,7 +36,7 @@ Public Class municipios
 
     <EdmScalarProperty(EntityKeyProperty:=True, IsNullable:=False)>
     <DataMember()>
-    Public Overloads Property CodigoMunicipio() As String
+    Public Property CodigoMunicipio() As String
         Get
             Return _CodigoMunicipio
         End Get
@@ -55,7 +55,7 @@ Public Class municipios
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMember()>
-    Public Overloads Property CodigoComarca() As String
+    Public Property CodigoComarca() As String
         Get
             Return _CodigoComarca
         End Get
@@ -68,7 +68,7 @@ Public Class municipios
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMember()>
-    Public Overloads Property CodigoProvincia() As String
+    Public Property CodigoProvincia() As String
         Get
             Return _CodigoProvincia
         End Get
@@ -81,7 +81,7 @@ Public Class municipios
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMember()>
-    Public Overloads Property Nombre() As String
+    Public Property Nombre() As String
         Get
             Return _Nombre
         End Get
@@ -94,7 +94,7 @@ Public Class municipios
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMember()>
-    Public Overloads Property DC() As String
+    Public Property DC() As String
         Get
             Return _DC
         End Get
@@ -117,7 +117,7 @@ Public Class municipios
     <SoapIgnore()>
     <DataMember()>
     <EdmRelationshipNavigationProperty("gestioncacoaModel", "FK_codigospostales_municipios", "codigospostales")>
-    Public Overloads Property codigospostales() As EntityCollection(Of codigospostales)
+    Public Property codigospostales() As EntityCollection(Of codigospostales)
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of codigospostales)("gestioncacoaModel.FK_codigospostales_municipios", "codigospostales")
         End Get
@@ -137,7 +137,7 @@ Public Class municipios
     <SoapIgnore()>
     <DataMember()>
     <EdmRelationshipNavigationProperty("gestioncacoaModel", "FK_municipios_comarcas", "comarcas")>
-    Public Overloads Property comarcas() As comarcas
+    Public Property comarcas() As comarcas
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of comarcas)("gestioncacoaModel.FK_municipios_comarcas", "comarcas").Value
         End Get
@@ -151,7 +151,7 @@ Public Class municipios
     ''' </summary>
     <Browsable(False)>
     <DataMember()>
-    Public Overloads Property comarcasReference() As EntityReference(Of comarcas)
+    Public Property comarcasReference() As EntityReference(Of comarcas)
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of comarcas)("gestioncacoaModel.FK_municipios_comarcas", "comarcas")
         End Get
@@ -170,7 +170,7 @@ Public Class municipios
     <SoapIgnore()>
     <DataMember()>
     <EdmRelationshipNavigationProperty("gestioncacoaModel", "FK_municipios_provincias", "provincias")>
-    Public Overloads Property provincias() As provincias
+    Public Property provincias() As provincias
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of provincias)("gestioncacoaModel.FK_municipios_provincias", "provincias").Value
         End Get
@@ -185,7 +185,7 @@ Public Class municipios
     ''' </summary>
     <Browsable(False)>
     <DataMember()>
-    Public Overloads Property provinciasReference() As EntityReference(Of provincias)
+    Public Property provinciasReference() As EntityReference(Of provincias)
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of provincias)("gestioncacoaModel.FK_municipios_provincias", "provincias")
         End Get

@@ -29,7 +29,7 @@ Public Class new_table
 
     <EdmScalarProperty(EntityKeyProperty:=True, IsNullable:=False)>
     <DataMember()>
-    Public Overloads Property idnew_table() As Integer
+    Public Property idnew_table() As Integer
         Get
             Return _idnew_table
         End Get
@@ -46,7 +46,7 @@ Public Class new_table
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMember()>
-    Public Overloads Property new_tablecol() As String
+    Public Property new_tablecol() As String
         Get
             Return _new_tablecol
         End Get

@@ -52,7 +52,7 @@ Public Class organos
     ''' </summary>
     <EdmScalarProperty(EntityKeyProperty:=True, IsNullable:=False)>
     <DataMember()>
-    Public Overloads Property idOrgano() As Integer
+    Public Property idOrgano() As Integer
         Get
             Return _idOrgano
         End Get
@@ -70,7 +70,7 @@ Public Class organos
     ''' </summary>
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMember()>
-    Public Overloads Property Nombre() As String
+    Public Property Nombre() As String
         Get
             Return _Nombre
         End Get
@@ -83,7 +83,7 @@ Public Class organos
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMember()>
-    Public Overloads Property FechaAlta() As Nullable(Of Date)
+    Public Property FechaAlta() As Nullable(Of Date)
         Get
             Return _FechaAlta
         End Get
@@ -96,7 +96,7 @@ Public Class organos
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMember()>
-    Public Overloads Property FechaBaja() As Nullable(Of Date)
+    Public Property FechaBaja() As Nullable(Of Date)
         Get
             Return _FechaBaja
         End Get
@@ -113,7 +113,7 @@ Public Class organos
     ''' </summary>
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMember()>
-    Public Overloads Property Codigo() As String
+    Public Property Codigo() As String
         Get
             Return _Codigo
         End Get
@@ -130,7 +130,7 @@ Public Class organos
     ''' </summary>
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMember()>
-    Public Overloads Property idCuentaCorreo() As Integer
+    Public Property idCuentaCorreo() As Integer
         Get
             Return _idCuentaCorreo
         End Get
@@ -143,7 +143,7 @@ Public Class organos
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMember()>
-    Public Overloads Property PrefijoRegistro() As String
+    Public Property PrefijoRegistro() As String
         Get
             Return _PrefijoRegistro
         End Get
@@ -156,7 +156,7 @@ Public Class organos
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMember()>
-    Public Overloads Property FechaInicioRegistro() As Nullable(Of Date)
+    Public Property FechaInicioRegistro() As Nullable(Of Date)
         Get
             Return _FechaInicioRegistro
         End Get
@@ -169,7 +169,7 @@ Public Class organos
 
     <EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
     <DataMember()>
-    Public Overloads Property idFirmanteRegistroEntrada() As Integer
+    Public Property idFirmanteRegistroEntrada() As Integer
         Get
             Return _idFirmanteRegistroEntrada
         End Get
@@ -193,7 +193,7 @@ Public Class organos
     <SoapIgnore()>
     <DataMember()>
     <EdmRelationshipNavigationProperty("gestioncacoaModel", "organos_cuentascorreo", "cuentascorreo")>
-    Public Overloads Property cuentascorreo() As cuentascorreo
+    Public Property cuentascorreo() As cuentascorreo
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of cuentascorreo)("gestioncacoaModel.organos_cuentascorreo", "cuentascorreo").Value
         End Get
@@ -211,7 +211,7 @@ Public Class organos
     ''' </summary>
     <Browsable(False)>
     <DataMember()>
-    Public Overloads Property cuentascorreoReference() As EntityReference(Of cuentascorreo)
+    Public Property cuentascorreoReference() As EntityReference(Of cuentascorreo)
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of cuentascorreo)("gestioncacoaModel.organos_cuentascorreo", "cuentascorreo")
         End Get
@@ -226,7 +226,7 @@ Public Class organos
     <SoapIgnore()>
     <DataMember()>
     <EdmRelationshipNavigationProperty("gestioncacoaModel", "organos_firmantes", "firmantesregistro")>
-    Public Overloads Property firmantesregistro() As firmantesregistro
+    Public Property firmantesregistro() As firmantesregistro
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of firmantesregistro)("gestioncacoaModel.organos_firmantes", "firmantesregistro").Value
         End Get
@@ -237,7 +237,7 @@ Public Class organos
 
     <Browsable(False)>
     <DataMember()>
-    Public Overloads Property firmantesregistroReference() As EntityReference(Of firmantesregistro)
+    Public Property firmantesregistroReference() As EntityReference(Of firmantesregistro)
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of firmantesregistro)("gestioncacoaModel.organos_firmantes", "firmantesregistro")
         End Get
@@ -257,7 +257,7 @@ Public Class organos
     <SoapIgnore()>
     <DataMember()>
     <EdmRelationshipNavigationProperty("gestioncacoaModel", "FK_personas_organos", "personas")>
-    Public Overloads Property personas() As EntityCollection(Of personas)
+    Public Property personas() As EntityCollection(Of personas)
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of personas)("gestioncacoaModel.FK_personas_organos", "personas")
         End Get
@@ -272,7 +272,7 @@ Public Class organos
     <SoapIgnore()>
     <DataMember()>
     <EdmRelationshipNavigationProperty("gestioncacoaModel", "FK_registroentrada_organos", "registroentrada")>
-    Public Overloads Property registroentrada() As EntityCollection(Of registroentrada)
+    Public Property registroentrada() As EntityCollection(Of registroentrada)
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of registroentrada)("gestioncacoaModel.FK_registroentrada_organos", "registroentrada")
         End Get
@@ -287,7 +287,7 @@ Public Class organos
     <SoapIgnore()>
     <DataMember()>
     <EdmRelationshipNavigationProperty("gestioncacoaModel", "FK_registrosalida_organos", "registrosalida")>
-    Public Overloads Property registrosalida() As EntityCollection(Of registrosalida)
+    Public Property registrosalida() As EntityCollection(Of registrosalida)
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of registrosalida)("gestioncacoaModel.FK_registrosalida_organos", "registrosalida")
         End Get
@@ -302,7 +302,7 @@ Public Class organos
     <SoapIgnore()>
     <DataMember()>
     <EdmRelationshipNavigationProperty("gestioncacoaModel", "FK_tiposregistroentrada_organos", "tiposregistroentrada")>
-    Public Overloads Property tiposregistroentrada() As EntityCollection(Of tiposregistroentrada)
+    Public Property tiposregistroentrada() As EntityCollection(Of tiposregistroentrada)
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of tiposregistroentrada)("gestioncacoaModel.FK_tiposregistroentrada_organos", "tiposregistroentrada")
         End Get
@@ -317,7 +317,7 @@ Public Class organos
     <SoapIgnore()>
     <DataMember()>
     <EdmRelationshipNavigationProperty("gestioncacoaModel", "FK_tiposregistrosalida_organos", "tiposregistrosalida")>
-    Public Overloads Property tiposregistrosalida() As EntityCollection(Of tiposregistrosalida)
+    Public Property tiposregistrosalida() As EntityCollection(Of tiposregistrosalida)
         Get
             Return CType(Me, IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of tiposregistrosalida)("gestioncacoaModel.FK_tiposregistrosalida_organos", "tiposregistrosalida")
         End Get
