@@ -23,7 +23,7 @@ Public Class simulaciones
     Public Property CostesProduccion() As CostesProduccionClass
         Get
             If _CostesProduccion Is Nothing Then
-                If idTipo = "1" Then
+                If idTipo = 1 Then
                     _CostesProduccion = tsl5.Utilidades.Deserializa(ficheros.Fichero, GetType(CostesProduccionClass), False)
                     Return _CostesProduccion
                 Else

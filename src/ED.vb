@@ -44,9 +44,7 @@ Public Class firmantesregistro
     ''' </summary>
     Public Property idPersona_Nulable() As Nullable(Of Integer)
         Get
-            Dim value As Nullable(Of Integer)
-            value = idPersona
-            Return value
+            Return idPersona
         End Get
         Set(ByVal value As Nullable(Of Integer))
             ' Nothing is ignored, so assigning Nothing leaves idPersona unchanged but still raises
@@ -55,7 +53,7 @@ Public Class firmantesregistro
             If value.HasValue Then
                 idPersona = value.Value
             End If
-            Call OnPropertyChanged("idPersona_Nulable")
+            OnPropertyChanged("idPersona_Nulable")
         End Set
     End Property
 

@@ -27,17 +27,15 @@ Public Class gestioncacoaEntities
     ''' </summary>
     Friend Function ObtieneIPCliente() As String
         Try
-            Dim conexion As String
             ' The query runs on this context's own store connection, so connection_id() names
             ' the session that runs it. The host column is the client address as the MySQL
             ' server sees it for that session, which is the machine running this code, not any
             ' end user behind it. First() throws when the process list returns no row, for
             ' example when the account cannot see its own entry.
-            conexion = Me.ExecuteStoreQuery(Of String)("select host from information_schema.processlist WHERE ID=connection_id()").First()
+            Dim host As String = Me.ExecuteStoreQuery(Of String)("select host from information_schema.processlist WHERE ID=connection_id()").First()
             ' TCP sessions report host as "address:port", so the port has to be cut off before
             ' the value is used as an address.
-            Dim partes As String() = conexion.Split(":"c)
-            Return partes(0)
+            Return host.Split(":"c)(0)
         Catch ex As Exception
             ' Every failure reaches the caller as a plain System.Exception with the same
             ' message. The original exception, with its real type and stack, is kept only as
@@ -121,9 +119,8 @@ Public Class gestioncacoaEntities
             ' No locking guards this check-then-create step, which is consistent with the rule
             ' that a context is used from one thread.
             If (_accesoherramienta Is Nothing) Then
-                ' The set name here must stay identical to the one used by
-                ' AddToaccesohierramienta's counterpart, AddToaccesoherramienta, because both
-                ' address the same entity set by name.
+                ' The set name here must stay identical to the one AddToaccesoherramienta uses,
+                ' because both address the same entity set by name.
                 _accesoherramienta = MyBase.CreateObjectSet(Of accesoherramienta)("accesoherramienta")
             End If
             Return _accesoherramienta

@@ -48,8 +48,7 @@ Public Class personas
             ' Only a missing link combined with True creates a new, blank usuarios and attaches it
             ' through the relationship; False unlinks the user, True keeps an existing link.
             If usuarios Is Nothing And value = True Then
-                Dim usu As New usuarios
-                usuarios = usu
+                usuarios = New usuarios
             ElseIf value = False Then
                 usuarios = Nothing
             End If
@@ -84,8 +83,7 @@ Public Class personas
     Public Property idOrgano_Nulable As Nullable(Of Integer)
         Get
             ' Always has a value, never Nothing, because idOrgano is a non-nullable column.
-            Dim valor As New Nullable(Of Integer)(idOrgano)
-            Return valor
+            Return idOrgano
         End Get
         Set(value As Nullable(Of Integer))
             ' Nothing leaves idOrgano unchanged, but the change notification is still raised.
