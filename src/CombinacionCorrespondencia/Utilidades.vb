@@ -6,17 +6,17 @@ Public Class Utilidades
     ''' Builds one merge record per registry entry, in list order, for the receipt acknowledgement
     ''' template. An empty list returns an empty list.
     ''' </summary>
-    Public Shared Function ObtieneCCAcuseRecibo(ByVal ListaPolizasG As List(Of bdBELTERIA.registroentrada), Optional ByVal MostrarProgreso As Boolean = False) As List(Of CombinacionCorrespondenciaAcuseRecibo)
+    Public Shared Function ObtieneCCAcuseRecibo(ByVal regs As List(Of bdBELTERIA.registroentrada), Optional ByVal MostrarProgreso As Boolean = False) As List(Of CombinacionCorrespondenciaAcuseRecibo)
         Try
             ' Shown before the database is opened, so the connection and path lookup also happen
             ' under the splash screen.
             If MostrarProgreso Then
-                DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)((System.Windows.WindowStartupLocation.CenterScreen))
+                DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)(System.Windows.WindowStartupLocation.CenterScreen)
             End If
             Dim ListaCombinacionCorrespondencia As New List(Of CombinacionCorrespondenciaAcuseRecibo)
             Dim Rec As CombinacionCorrespondenciaAcuseRecibo
             Dim Contador As Integer = 0
-            Dim TotalRegLista As Integer = ListaPolizasG.Count()
+            Dim TotalRegLista As Integer = regs.Count()
 
             Using bd As gestioncacoaEntities = bdBELTERIA.Utilidades.NuevaConexion()
 
@@ -27,7 +27,7 @@ Public Class Utilidades
                 ' long Spanish date.
                 Dim FecCa As String = tsl5.Utilidades.FechaEnCastellano(bdBELTERIA.Utilidades.AhoraMysql(bd), tsl5.FormatoFechasEnum.FechasLargas)
 
-                For Each Reg In ListaPolizasG
+                For Each Reg In regs
                     Contador = Contador + 1
                     ' The counter is 1-based; the third of ten records shows "Preparando informe (3 de
                     ' 10 registros)".
@@ -79,7 +79,7 @@ Public Class Utilidades
     Public Shared Function ObtieneCCAcuseReciboDescarga(ByVal regs As List(Of bdBELTERIA.registrosalida), Optional ByVal MostrarProgreso As Boolean = False) As List(Of CombinacionCorrespondenciaAcuseReciboDescarga)
         Try
             If MostrarProgreso Then
-                DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)((System.Windows.WindowStartupLocation.CenterScreen))
+                DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)(System.Windows.WindowStartupLocation.CenterScreen)
             End If
             Dim ListaCombinacionCorrespondencia As New List(Of CombinacionCorrespondenciaAcuseReciboDescarga)
             Dim Rec As CombinacionCorrespondenciaAcuseReciboDescarga
@@ -162,7 +162,7 @@ Public Class Utilidades
     Public Shared Function ObtieneCCJustificanteNoDescarga(ByVal regs As List(Of bdBELTERIA.registrosalida), Optional ByVal MostrarProgreso As Boolean = False) As List(Of CombinacionCorrespondenciaJustificanteNoDescarga)
         Try
             If MostrarProgreso Then
-                DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)((System.Windows.WindowStartupLocation.CenterScreen))
+                DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)(System.Windows.WindowStartupLocation.CenterScreen)
             End If
             Dim ListaCombinacionCorrespondencia As New List(Of CombinacionCorrespondenciaJustificanteNoDescarga)
             Dim Rec As CombinacionCorrespondenciaJustificanteNoDescarga
@@ -228,19 +228,19 @@ Public Class Utilidades
     Public Shared Function ObtieneCCCalculoCostes(ByVal ListaSimulaciones As List(Of CostesProduccionClass), Optional ByVal MostrarProgreso As Boolean = False) As List(Of CombinacionCorrespondenciaCostesProduccion)
         Try
             If MostrarProgreso Then
-                DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)((System.Windows.WindowStartupLocation.CenterScreen))
+                DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)(System.Windows.WindowStartupLocation.CenterScreen)
             End If
 
             Dim ListaCombinacionCorrespondencia As New List(Of CombinacionCorrespondenciaCostesProduccion)
             Dim Rec As CombinacionCorrespondenciaCostesProduccion
-            Dim x As Integer = 0
+            Dim Contador As Integer = 0
             Dim TotalRegLista As Integer = ListaSimulaciones.Count()
 
             Dim bd As gestioncacoaEntities = bdBELTERIA.Utilidades.NuevaConexion()
 
             For Each Sim In ListaSimulaciones
-                x = x + 1
-                If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.SetState("Preparando informe (" & x.ToString & " de " & TotalRegLista.ToString & " registros)")
+                Contador = Contador + 1
+                If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.SetState("Preparando informe (" & Contador.ToString & " de " & TotalRegLista.ToString & " registros)")
                 Rec = New CombinacionCorrespondenciaCostesProduccion()
 
                 With Rec
@@ -291,19 +291,19 @@ Public Class Utilidades
     Public Shared Function ObtieneCCCalculoCostesSimplificado(ByVal ListaSimulaciones As List(Of CostesProduccionSimplificados), Optional ByVal MostrarProgreso As Boolean = False) As List(Of CombinacionCorrespondenciaCostesProduccionSimplificado)
         Try
             If MostrarProgreso Then
-                DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)((System.Windows.WindowStartupLocation.CenterScreen))
+                DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)(System.Windows.WindowStartupLocation.CenterScreen)
             End If
 
             Dim ListaCombinacionCorrespondencia As New List(Of CombinacionCorrespondenciaCostesProduccionSimplificado)
             Dim Rec As CombinacionCorrespondenciaCostesProduccionSimplificado
-            Dim x As Integer = 0
+            Dim Contador As Integer = 0
             Dim TotalRegLista As Integer = ListaSimulaciones.Count()
 
             Dim bd As gestioncacoaEntities = bdBELTERIA.Utilidades.NuevaConexion()
 
             For Each Sim In ListaSimulaciones
-                x = x + 1
-                If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.SetState("Preparando informe (" & x.ToString & " de " & TotalRegLista.ToString & " registros)")
+                Contador = Contador + 1
+                If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.SetState("Preparando informe (" & Contador.ToString & " de " & TotalRegLista.ToString & " registros)")
                 Rec = New CombinacionCorrespondenciaCostesProduccionSimplificado()
 
                 With Rec
@@ -346,7 +346,7 @@ Public Class Utilidades
     Public Shared Function ObtieneCCURBAND(ByVal ListaSimulaciones As List(Of HerramientaUrband), Optional ByVal MostrarProgreso As Boolean = False) As List(Of CombinacionCorrespondenciaURBAND)
         Try
             If MostrarProgreso Then
-                DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)((System.Windows.WindowStartupLocation.CenterScreen))
+                DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)(System.Windows.WindowStartupLocation.CenterScreen)
             End If
 
             Dim ListaCombinacionCorrespondencia As New List(Of CombinacionCorrespondenciaURBAND)
@@ -404,19 +404,19 @@ Public Class Utilidades
     Public Shared Function ObtieneCCURBANDSimp(ByVal ListaSimulaciones As List(Of HerramientaUrbandSimplificados), Optional ByVal MostrarProgreso As Boolean = False) As List(Of CombinacionCorrespondenciaURBANDSimp)
         Try
             If MostrarProgreso Then
-                DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)((System.Windows.WindowStartupLocation.CenterScreen))
+                DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)(System.Windows.WindowStartupLocation.CenterScreen)
             End If
 
             Dim ListaCombinacionCorrespondencia As New List(Of CombinacionCorrespondenciaURBANDSimp)
             Dim Rec As CombinacionCorrespondenciaURBANDSimp
-            Dim x As Integer = 0
+            Dim Contador As Integer = 0
             Dim TotalRegLista As Integer = ListaSimulaciones.Count()
 
             Dim bd As gestioncacoaEntities = bdBELTERIA.Utilidades.NuevaConexion()
 
             For Each Sim In ListaSimulaciones
-                x = x + 1
-                If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.SetState("Preparando informe (" & x.ToString & " de " & TotalRegLista.ToString & " registros)")
+                Contador = Contador + 1
+                If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.SetState("Preparando informe (" & Contador.ToString & " de " & TotalRegLista.ToString & " registros)")
                 Rec = New CombinacionCorrespondenciaURBANDSimp()
 
                 With Rec
@@ -455,7 +455,7 @@ Public Class Utilidades
     Friend Shared Function FusionaPlantillaConDatos(ByVal Plantilla As Byte(), ByVal Datos As Object, Optional ByVal MostrarProgreso As Boolean = False) As System.IO.MemoryStream
         Try
             If MostrarProgreso Then
-                DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)((System.Windows.WindowStartupLocation.CenterScreen))
+                DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)(System.Windows.WindowStartupLocation.CenterScreen)
             End If
             If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.SetState("Fusionando datos ...")
 
@@ -510,7 +510,7 @@ Public Class Utilidades
             ' screen during printing.
             Dim MemoryStream As System.IO.MemoryStream = FusionaPlantillaConDatos(Plantilla, Datos)
             ' This overload always shows the splash screen; it takes no progress flag.
-            DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)((System.Windows.WindowStartupLocation.CenterScreen))
+            DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)(System.Windows.WindowStartupLocation.CenterScreen)
             DevExpress.Xpf.Core.DXSplashScreen.SetState("Imprimiendo ...")
             MemoryStream.Seek(0, System.IO.SeekOrigin.Begin)
             Using Documento As New DevExpress.XtraRichEdit.RichEditControl
@@ -543,7 +543,7 @@ Public Class Utilidades
         Try
             Dim MemoryStream As System.IO.MemoryStream = FusionaPlantillaConDatos(Plantilla, Datos)
             If MostrarProgreso Then
-                DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)((System.Windows.WindowStartupLocation.CenterScreen))
+                DevExpress.Xpf.Core.DXSplashScreen.Show(Of tsWPF.SplashScreenJalberen)(System.Windows.WindowStartupLocation.CenterScreen)
             End If
             If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.SetState("Generando PDF ...")
             MemoryStream.Seek(0, System.IO.SeekOrigin.Begin)
@@ -552,9 +552,9 @@ Public Class Utilidades
                 ' Closed here, before the export. The Finally still checks IsActive, because this line
                 ' may already have closed it.
                 If MostrarProgreso Then DevExpress.Xpf.Core.DXSplashScreen.Close()
-                Dim MemoryStream2 As New System.IO.MemoryStream()
-                Documento.ExportToPdf(MemoryStream2)
-                Return MemoryStream2.ToArray()
+                Dim PDF As New System.IO.MemoryStream()
+                Documento.ExportToPdf(PDF)
+                Return PDF.ToArray()
             End Using
 
         Catch ex As Exception
